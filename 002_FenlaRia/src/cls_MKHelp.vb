@@ -160,13 +160,21 @@ Public Class cls_MKHelp
         Return True
     End Function
 
+    ''' <summary>
+    ''' Writes a new map file with the "doc" root and empty "chm" and "web" elements and loads it.
+    ''' Their empty CDATA children survive a reload, so callers can replace each element's child.
+    ''' </summary>
     Public Shared Function CreateMapFile() As Boolean
-        If Not m_XMLMapFileLocation Is Nothing Then
-            If System.IO.File.Exists(m_XMLMapFileLocation) = True Then
-            End If
-        End If
-
-
+        If m_XMLMapFileLocation Is Nothing Then Return False
+        Dim xDoc As New Xml.XmlDocument
+        Dim nRoot As Xml.XmlNode = xDoc.AppendChild(xDoc.CreateElement("doc"))
+        For Each sName As String In {"chm", "web"}
+            nRoot.AppendChild(xDoc.CreateElement(sName)).AppendChild(xDoc.CreateCDataSection(""))
+        Next
+        xDoc.Save(m_XMLMapFileLocation)
+        m_XMLMappings = New Xml.XmlDocument
+        m_XMLMappings.Load(m_XMLMapFileLocation)
+        Return True
     End Function
 
     ''' <summary>

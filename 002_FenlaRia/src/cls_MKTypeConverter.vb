@@ -279,7 +279,7 @@ Public NotInheritable Class cls_MKTypeConverter
 	''' <param name="Value"></param>
 	''' <returns></returns>
 	''' <remarks></remarks>
-	Public Shared Function NZ(ByVal Value As Object, ByVal ValueIfNullOrNothing As Object) As Object
+	Public Shared Function NZ(ByVal Value As Object, Optional ByVal ValueIfNullOrNothing As Object = Nothing) As Object
 		Try
 			If isNULL(Value) Then Return ValueIfNullOrNothing
 			Return Value

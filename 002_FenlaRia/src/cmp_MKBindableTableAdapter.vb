@@ -250,7 +250,7 @@ Public Class cmp_MKBindableTableAdapter
                     If cls_MKSQLDataAccess.HasColumn(_DT_DefaultValues, dc.ColumnName) Then dr = _DT_DefaultValues.Select("ColumnName = '" & dc.ColumnName & "'")
                     If Not dr Is Nothing AndAlso dr.Length > 0 Then
                         Try
-                            e.Row.Item(dc.ColumnName) = cls_MKSQLDataAccess.getScalarValue(Connection, , "SELECT " & dr(0)("DefaultValueExpression"), IIf(UseTransaction, _transaction, Nothing))
+                            e.Row.Item(dc.ColumnName) = cls_MKSQLDataAccess.getScalarValue(Connection, 0, "SELECT " & dr(0)("DefaultValueExpression"), IIf(UseTransaction, _transaction, Nothing))
                         Catch ex As Exception
 
                         End Try
@@ -1065,9 +1065,9 @@ Public Class cmp_MKBindableTableAdapter
                 Dim WasClosed As Boolean = OpenConnection()
                 If UseSafeDelete Then
                     'Löschversuch
-                    cls_MKSQLDataAccess.FireStoredProcedure_ReturnDT(Connection, , , "[dbo].[gp_SafeDelete]", Transaction, TableName, IdentityColumn, dr.Item(IdentityColumn, DataRowVersion.Original).ToString, True, frv)
+                    cls_MKSQLDataAccess.FireStoredProcedure_ReturnDT(Connection, 0, Nothing, "[dbo].[gp_SafeDelete]", Transaction, TableName, IdentityColumn, dr.Item(IdentityColumn, DataRowVersion.Original).ToString, True, frv)
                 Else
-                    If Not cls_MKSQLDataAccess.FireProcedure(Connection, , "DELETE " & TableName & " WHERE " & IdentityColumn & " = " & dr.Item(IdentityColumn, DataRowVersion.Original).ToString, Transaction) Then
+                    If Not cls_MKSQLDataAccess.FireProcedure(Connection, 0, "DELETE " & TableName & " WHERE " & IdentityColumn & " = " & dr.Item(IdentityColumn, DataRowVersion.Original).ToString, Transaction) Then
                         frv.ValObject = 0
                     End If
                 End If
