@@ -643,7 +643,7 @@ Public NotInheritable Class cls_MKTypeConverter
 
 				Case "Bool"
 					Del = Mid(Del, 6)
-					Return Convert.ToBoolean(Del)
+					Return Convert.ToBoolean(Convert.ToInt32(Del))
 				Case "Date"
 					Del = Mid(Del, 6)
 					Return Convert.ToDateTime(Del)
