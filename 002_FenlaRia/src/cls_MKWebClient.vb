@@ -12,8 +12,9 @@ Public Class cls_MKWebClient
             End If
 
 
-            Dim s As System.IO.Stream = oClient.OpenRead(sURL)
-            FetchURLToString = (New System.IO.StreamReader(s)).ReadToEnd
+            Using s As System.IO.Stream = oClient.OpenRead(sURL)
+                FetchURLToString = (New System.IO.StreamReader(s)).ReadToEnd
+            End Using
         Catch ex As Exception
             If ShowError Then MsgBox("Error while fetching data from the web: " & ex.Message, MsgBoxStyle.Information, "Error")
             ErrorText = "Error while fetching data from the web: " & ex.Message

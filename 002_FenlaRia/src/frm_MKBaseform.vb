@@ -123,7 +123,7 @@ Public Class frm_MKBaseform
                     ' itself. A different BindingSource over the same data and member is also
                     ' switched.
                     If currentBS.DataSource Is BS_Old.DataSource AndAlso cls_MKTypeConverter.NZ(currentBS.DataMember, "xxx") = cls_MKTypeConverter.NZ(BS_Old.DataMember, "xxx") Then
-                        CallByName(c, "set_DataSource", CallType.Set, BS_New)
+                        CallByName(c, "set_DataSource", CallType.Method, BS_New)
                     End If
                 End If
 
