@@ -41,9 +41,9 @@ Public Interface IDDSettingHandler(Of T As Windows.Forms.Control)
         ''' These default to the shared functions in cls_DDSettingHandlerDelegates(Of T). Assign a
         ''' delegate to replace them.
         ''' </summary>
-        Public Property SaveSettingsFunction As cls_DDSettingHandlerDelegates(Of T).SaveSettingsDelegate = AddressOf cls_DDSettingHandlerDelegates(Of T).SaveSettingsFunction
-        Public Property LoadSettingsFunction As cls_DDSettingHandlerDelegates(Of T).LoadSettingsDelegate = AddressOf cls_DDSettingHandlerDelegates(Of T).LoadSettingsFunction
-        Public Property GetIdentFunction As cls_DDSettingHandlerDelegates(Of T).GetIdentDelegate = AddressOf cls_DDSettingHandlerDelegates(Of T).GetIdentFunction
+        Public Property SaveSettingsFunction As cls_DDSettingHandlerDelegates(Of T).SaveSettingsDelegate = cls_DDSettingHandlerDelegates(Of T).SaveSettingsFunction
+        Public Property LoadSettingsFunction As cls_DDSettingHandlerDelegates(Of T).LoadSettingsDelegate = cls_DDSettingHandlerDelegates(Of T).LoadSettingsFunction
+        Public Property GetIdentFunction As cls_DDSettingHandlerDelegates(Of T).GetIdentDelegate = cls_DDSettingHandlerDelegates(Of T).GetIdentFunction
 
         Private WithEvents _MainForm As Windows.Forms.Form
         Private WithEvents _MainUserControl As Windows.Forms.UserControl

@@ -246,7 +246,7 @@ Public NotInheritable Class cls_MKTypeConverter
 	''' <param name="ValueIfNullOrNothing"></param>
 	''' <returns></returns>
 	''' <remarks></remarks>
-	Public Shared Function NZ(Of T As Structure)(ByVal Value As Object, ByVal ValueIfNullOrNothing As T) As T
+	Public Shared Function NZ(Of T)(ByVal Value As Object, Optional ByVal ValueIfNullOrNothing As T = Nothing) As T
 		Try
 			If isNULL(Value) Then Return ValueIfNullOrNothing
 			' A value that cannot be cast gives the fallback instead of an exception.

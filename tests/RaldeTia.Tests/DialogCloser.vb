@@ -1,0 +1,24 @@
+''' <summary>Closes every message box that opens while it lives, and keeps their texts.</summary>
+Public Class DialogCloser
+  Implements IDisposable
+  Private WithEvents _Timer As New Timer With {.Interval = 50}
+  Public ReadOnly Texts As New List(Of String)
+
+  Public Sub New()
+    _Timer.Start()
+  End Sub
+
+  Private Sub Tick(sender As Object, e As EventArgs) Handles _Timer.Tick
+    For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+      If f.GetType().Name = "MessageBoxForm" Then
+        Dim fld As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Texts.Add(If(fld Is Nothing, f.Text, CStr(fld.GetValue(f))))
+        f.Close()
+      End If
+    Next
+  End Sub
+
+  Public Sub Dispose() Implements IDisposable.Dispose
+    _Timer.Dispose()
+  End Sub
+End Class
