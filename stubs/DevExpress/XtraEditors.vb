@@ -468,7 +468,11 @@ Namespace DevExpress.XtraEditors.ViewInfo
         Return _Edit.ClientRectangle
       End Get
     End Property
-    Public ReadOnly Property BorderPainter As New BorderPainter(_Edit)
+    Public ReadOnly Property BorderPainter As BorderPainter
+      Get
+        Return New BorderPainter(_Edit)
+      End Get
+    End Property
     Public Function CalcHeight(ByVal cache As Utils.Drawing.GraphicsCache, ByVal width As Integer) As Integer Implements IHeightAdaptable.CalcHeight
       Return TextRenderer.MeasureText(cache.Graphics, If(_Edit.Text = "", " ", _Edit.Text), _Edit.Font, New Size(Math.Max(width, 1), Integer.MaxValue), TextFormatFlags.WordBreak Or TextFormatFlags.TextBoxControl).Height
     End Function
