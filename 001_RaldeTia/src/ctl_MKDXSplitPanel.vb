@@ -119,6 +119,22 @@ Imports DevExpress.XtraEditors
 
 #Region "Private Functions"
 
+    Private Sub _SettingHandler_DDBeforeLoadSettings(Sender As Object, e As cls_DDSettingHandlerDelegates(Of ctl_MKDXSplitPanel).SettingEventArg_WithCancelOption) Handles _SettingHandler.DDBeforeLoadSettings
+        RaiseEvent DDBeforeLoadSettings(Me, e)
+    End Sub
+
+    Private Sub _SettingHandler_DDAfterLoadSettings(Sender As Object, e As cls_DDSettingHandlerDelegates(Of ctl_MKDXSplitPanel).SettingEventArg_WithResult) Handles _SettingHandler.DDAfterLoadSettings
+        RaiseEvent DDAfterLoadSettings(Me, e)
+    End Sub
+
+    Private Sub _SettingHandler_DDBeforeSaveSettings(Sender As Object, e As cls_DDSettingHandlerDelegates(Of ctl_MKDXSplitPanel).SettingEventArg_WithCancelOption) Handles _SettingHandler.DDBeforeSaveSettings
+        RaiseEvent DDBeforeSaveSettings(Me, e)
+    End Sub
+
+    Private Sub _SettingHandler_DDAfterSaveSettings(Sender As Object, e As cls_DDSettingHandlerDelegates(Of ctl_MKDXSplitPanel).SettingEventArg_WithResult) Handles _SettingHandler.DDAfterSaveSettings
+        RaiseEvent DDAfterSaveSettings(Me, e)
+    End Sub
+
     ''' <summary>
     ''' The layout is saved when the main form is disposed, not when this panel is; the result of
     ''' SaveSettings is ignored.

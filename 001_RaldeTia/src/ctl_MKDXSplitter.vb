@@ -83,6 +83,22 @@ Imports DevExpress.XtraEditors
         MyBase.OnPaint(e)
     End Sub
 
+    Private Sub _SettingHandler_DDBeforeLoadSettings(Sender As Object, e As cls_DDSettingHandlerDelegates(Of ctl_MKDXSplitter).SettingEventArg_WithCancelOption) Handles _SettingHandler.DDBeforeLoadSettings
+        RaiseEvent DDBeforeLoadSettings(Me, e)
+    End Sub
+
+    Private Sub _SettingHandler_DDAfterLoadSettings(Sender As Object, e As cls_DDSettingHandlerDelegates(Of ctl_MKDXSplitter).SettingEventArg_WithResult) Handles _SettingHandler.DDAfterLoadSettings
+        RaiseEvent DDAfterLoadSettings(Me, e)
+    End Sub
+
+    Private Sub _SettingHandler_DDBeforeSaveSettings(Sender As Object, e As cls_DDSettingHandlerDelegates(Of ctl_MKDXSplitter).SettingEventArg_WithCancelOption) Handles _SettingHandler.DDBeforeSaveSettings
+        RaiseEvent DDBeforeSaveSettings(Me, e)
+    End Sub
+
+    Private Sub _SettingHandler_DDAfterSaveSettings(Sender As Object, e As cls_DDSettingHandlerDelegates(Of ctl_MKDXSplitter).SettingEventArg_WithResult) Handles _SettingHandler.DDAfterSaveSettings
+        RaiseEvent DDAfterSaveSettings(Me, e)
+    End Sub
+
     ''' <summary>
     ''' Saving follows the main form's disposal as reported by the handler, not the disposal of this
     ''' splitter.
