@@ -57,6 +57,14 @@ Namespace DevExpress.XtraGrid
       RaiseEvent ViewRemoved(Me, New ViewOperationEventArgs(baseView))
     End Sub
 
+    ''' <summary>The grid's own MouseDown handlers run first, then the views'.</summary>
+    Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+      MyBase.OnMouseDown(e)
+      For Each v As BaseView In Views
+        If TypeOf v Is GridView Then CType(v, GridView).RaiseMouseDown(e)
+      Next
+    End Sub
+
     Protected Overrides Sub OnCreateControl()
       MyBase.OnCreateControl()
       RaiseEvent Load(Me, EventArgs.Empty)
@@ -106,8 +114,19 @@ Namespace DevExpress.XtraGrid.Views.Base
       MyBase.New(grid)
     End Sub
 
+    Private ReadOnly _Columns As New GridColumnCollection
+    ''' <summary>Filled from the data source's fields when first read with a data source set.</summary>
     <Utils.Serializing.XtraSerializableProperty()>
-    Public ReadOnly Property Columns As New GridColumnCollection
+    Public ReadOnly Property Columns As GridColumnCollection
+      Get
+        If _Columns.Count = 0 AndAlso GridControl.DataSource IsNot Nothing Then
+          For Each pd As PropertyDescriptor In ListBindingHelper.GetListItemProperties(GridControl.DataSource)
+            _Columns.AddField(pd.Name)
+          Next
+        End If
+        Return _Columns
+      End Get
+    End Property
     <Utils.Serializing.XtraSerializableProperty()>
     Public Property ActiveFilterEnabled As Boolean = True
     <Utils.Serializing.XtraSerializableProperty()>
@@ -161,11 +180,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
     Public Sub New(ByVal grid As GridControl)
       MyBase.New(grid)
-      AddHandler grid.MouseDown, Sub(s, e) RaiseEvent MouseDown(Me, e)
     End Sub
 
     <Utils.Serializing.XtraSerializableProperty()>
     Public ReadOnly Property OptionsView As New GridOptionsView
+
+    Friend Sub RaiseMouseDown(ByVal e As MouseEventArgs)
+      RaiseEvent MouseDown(Me, e)
+    End Sub
 
     Public ReadOnly Property IsDraggingState As Boolean
       Get
