@@ -1,4 +1,4 @@
-''' <summary>Closes every message box that opens while it lives, and keeps their texts.</summary>
+''' <summary>Answers every message box that opens while it lives with its first button, and keeps their texts.</summary>
 Public Class DialogCloser
   Implements IDisposable
   Private WithEvents _Timer As New Timer With {.Interval = 50}
@@ -13,10 +13,17 @@ Public Class DialogCloser
       If f.GetType().Name = "MessageBoxForm" Then
         Dim fld As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Texts.Add(If(fld Is Nothing, f.Text, CStr(fld.GetValue(f))))
-        f.Close()
+        Dim button As Button = f.Controls.OfType(Of Button)().FirstOrDefault()
+        If button IsNot Nothing Then button.PerformClick() Else f.Close()
       End If
     Next
   End Sub
+
+  ''' <summary>Shows the form modally and runs the answer once it is open.</summary>
+  Public Shared Function ShowDialogAnswered(ByVal frm As Form, ByVal answer As Action(Of Form)) As DialogResult
+    AddHandler frm.Shown, Sub() frm.BeginInvoke(answer, frm)
+    Return frm.ShowDialog()
+  End Function
 
   Public Sub Dispose() Implements IDisposable.Dispose
     _Timer.Dispose()
