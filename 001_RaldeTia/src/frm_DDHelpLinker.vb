@@ -66,21 +66,20 @@ Public Class frm_DDHelpLinker
             XtraMessageBox.Show("Map Datei wurde nicht definiert!", "Fehler")
             Exit Sub
         Else
+            ' If the map file is missing, it is created through the settings dialog; if that fails, no
+            ' topics or links are loaded.
+            If Not System.IO.File.Exists(cls_MKHelp.m_XMLMapFileLocation) Then
+                XtraMessageBox.Show("Es wurde noch keine Map Datei, die die Verlinkungen enthält gefunden, bitte stellen Sie die Grundeinstellungen für eine neue Datei im folgenden Dialog ein.", "Hinweis")
+                If Not cls_MKHelp.CreateMapFile() Then
+                    XtraMessageBox.Show("Map Datei " & cls_MKHelp.m_XMLMapFileLocation & " konnte nicht erstellt werden!", "Fehler")
+                    Exit Sub
+                End If
+            End If
             Try
                 cls_MKHelp.m_XMLMappings.Load(cls_MKHelp.m_XMLMapFileLocation)
             Catch ex As Exception
                 Exit Sub
             End Try
-        End If
-
-        ' If the map file is missing, it is created through the settings dialog; if that fails, no
-        ' topics or links are loaded.
-        If Not System.IO.File.Exists(cls_MKHelp.m_XMLMapFileLocation) Then
-            XtraMessageBox.Show("Es wurde noch keine Map Datei, die die Verlinkungen enthält gefunden, bitte stellen Sie die Grundeinstellungen für eine neue Datei im folgenden Dialog ein.", "Hinweis")
-            If Not cls_MKHelp.CreateMapFile() Then
-                XtraMessageBox.Show("Map Datei " & cls_MKHelp.m_XMLMapFileLocation & " konnte nicht erstellt werden!", "Fehler")
-                Exit Sub
-            End If
         End If
 
         'Erstellt und Füllst Lookuptable (DataTable)

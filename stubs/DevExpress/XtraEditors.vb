@@ -152,7 +152,10 @@ Namespace DevExpress.XtraEditors
     End Sub
   End Class
 
-  ''' <summary>A drop-down list over Properties.DataSource; EditValue is the ValueMember of the chosen row.</summary>
+  ''' <summary>
+  ''' A drop-down list over Properties.DataSource; EditValue is the ValueMember of the chosen row,
+  ''' or a value set from code that no row holds.
+  ''' </summary>
   Public Class LookUpEdit
     Inherits ComboBox
     Public Property ToolTip As String
@@ -160,6 +163,8 @@ Namespace DevExpress.XtraEditors
     Public Event EditValueChanged As EventHandler
     Public Overridable Property SuperTip As SuperToolTip
     Public ReadOnly Property Properties As New RepositoryItemLookUpEdit(Me)
+    Private _EditValue As Object
+    Private _Setting As Boolean
 
     Public Sub New()
       DropDownStyle = ComboBoxStyle.DropDownList
@@ -168,20 +173,24 @@ Namespace DevExpress.XtraEditors
     <Bindable(True)>
     Public Overridable Property EditValue As Object
       Get
-        Return SelectedValue
+        Return _EditValue
       End Get
       Set(value As Object)
-        If value Is Nothing OrElse IsDBNull(value) Then
-          MyBase.SelectedIndex = -1
-        Else
-          SelectedValue = value
-        End If
+        If Object.Equals(_EditValue, value) Then Return
+        _EditValue = value
+        _Setting = True
+        If value Is Nothing OrElse IsDBNull(value) Then MyBase.SelectedIndex = -1 Else SelectedValue = value
+        _Setting = False
+        RaiseEvent EditValueChanged(Me, EventArgs.Empty)
       End Set
     End Property
 
     Protected Overrides Sub OnSelectedValueChanged(ByVal e As EventArgs)
       MyBase.OnSelectedValueChanged(e)
-      RaiseEvent EditValueChanged(Me, e)
+      If Not _Setting AndAlso MyBase.SelectedIndex >= 0 AndAlso Not Object.Equals(_EditValue, SelectedValue) Then
+        _EditValue = SelectedValue
+        RaiseEvent EditValueChanged(Me, e)
+      End If
     End Sub
   End Class
 
