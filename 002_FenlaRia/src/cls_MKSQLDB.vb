@@ -254,15 +254,44 @@ Public NotInheritable Class cls_MKSQLDB
             Return False
         End Try
     End Function
+    ''' <summary>
+    ''' Asks for a user and a password in frm_MKGenericLogin; True and the entered values on OK.
+    ''' </summary>
     Public Shared Function getGenericLogin(Caption As String, UserCaption As String, PwdCaption As String, EnableUserEdit As Boolean, ByRef UserName As String, ByRef UserPwd As String) As Boolean
+        Using frm As New frm_MKGenericLogin
+            frm.Text = Caption : frm.lbl_User.Text = UserCaption : frm.lbl_Pass.Text = PwdCaption
+            frm.txb_User.Text = UserName : frm.txb_User.Enabled = EnableUserEdit
+            frm.btn_OK.DialogResult = DialogResult.OK : frm.btn_Cancel.DialogResult = DialogResult.Cancel
+            If frm.ShowDialog() <> DialogResult.OK Then Return False
+            UserName = frm.txb_User.Text : UserPwd = frm.txb_Pass.Text
+            Return True
+        End Using
     End Function
     Public Shared Function ChangeCurrentUserPassword(cnn As SqlClient.SqlConnection) As Boolean
+        Return ChangeUserPassword(cnn, New SqlClient.SqlConnectionStringBuilder(cnn.ConnectionString).UserID)
     End Function
     Public Shared Function ChangeUserPassword(cnn As SqlClient.SqlConnection, LoginName As String) As Boolean
+        Dim Password As String = ""
+        Try
+            If Not getGenericLogin("Change password", "Login:", "New password:", False, LoginName, Password) Then Return False
+            Return FireProcedure(cnn, 0, "EXEC sp_password NULL, " & getSQLParameter(Password, LoginName))
+        Catch
+            Return False
+        End Try
     End Function
+    ''' <summary>
+    ''' Asks for the new database role of the user, with Hinweis as the dialog's caption.
+    ''' </summary>
     Public Shared Sub ChangeUserRole(cnn As SqlClient.SqlConnection, LoginName As String, Hinweis As String)
+        Dim RoleName As String = ""
+        Try
+            If getGenericLogin(Hinweis, "User:", "Role:", False, LoginName, RoleName) Then FireProcedure(cnn, 0, "EXEC sp_addrolemember " & getSQLParameter(RoleName, LoginName))
+        Catch
+        End Try
     End Sub
     Public Shared Sub AddServerLoginGUI(cnn As SqlClient.SqlConnection)
+        Dim LoginName As String = "", Password As String = ""
+        If getGenericLogin("Add login", "Login:", "Password:", True, LoginName, Password) Then AddServerLogin(cnn, LoginName, Password)
     End Sub
 #End Region
 
