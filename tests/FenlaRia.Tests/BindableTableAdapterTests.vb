@@ -1,0 +1,62 @@
+Imports System.Data.SqlClient
+
+Public Class BindableTableAdapterTests
+  Private Shared Function Db() As SqlConnection
+    Return StandIn.Connect(
+      "CREATE TABLE [dbo].[Items] (id int IDENTITY(1,1) PRIMARY KEY, name nvarchar(50) NULL, cat nvarchar(10) NULL)",
+      "INSERT INTO Items (name, cat) VALUES ('a', 'x'); INSERT INTO Items (name, cat) VALUES ('b', 'y'); INSERT INTO Items (name, cat) VALUES ('c', 'x')",
+      "CREATE VIEW v_Items AS SELECT id, name FROM Items WHERE cat = 'x'",
+      "CREATE PROCEDURE [dbo].[gp_ItemsByCat] @cat nvarchar(10) AS SELECT * FROM Items WHERE cat = @cat; RETURN 1",
+      "CREATE PROCEDURE [dbo].[gp_SafeDelete] @table nvarchar(100), @column nvarchar(100), @id nvarchar(20), @delete bit AS DELETE FROM Items WHERE id = @id AND name <> 'keep'; RETURN changes()")
+  End Function
+
+  Private Shared Function Count(cnn As SqlConnection, where As String) As Long
+    Return cls_MKSQLDataAccess.getScalarValue(cnn, 0, "SELECT COUNT(*) FROM Items WHERE " & where)
+  End Function
+
+  <Fact>
+  Public Sub Fill_Table_View_Procedure_And_ValueList()
+    Using cnn As SqlConnection = Db()
+      Dim ta As New cmp_MKBindableTableAdapter(cnn, FillMethod.TableOrView, "Items")
+      Dim events As New List(Of String)
+      AddHandler ta.BeforeFill, Sub(s, e) events.Add("before")
+      AddHandler ta.AfterFill, Sub(s, e) events.Add("after")
+      ta.Fill()
+      Assert.Equal(3, ta.Table.Rows.Count)
+      Assert.Equal({"before", "after"}, events.ToArray())
+      AddHandler ta.BeforeFill, Sub(s, e) e.Cancel = True
+      cls_MKSQLDataAccess.FireProcedure(cnn, 0, "INSERT INTO Items (name) VALUES ('d')")
+      ta.Fill()
+      Assert.Equal(3, ta.Table.Rows.Count)   ' cancelled
+
+      Dim view As New cmp_MKBindableTableAdapter(cnn, FillMethod.TableOrView, "[dbo].[v_Items]")
+      view.Fill()
+      Assert.Equal(2, view.Table.Rows.Count)
+
+      Dim sp As New cmp_MKBindableTableAdapter(cnn, FillMethod.StoredProcedure, "[dbo].[gp_ItemsByCat]")
+      sp.Fill("y")
+      Assert.Single(sp.Table.Rows)
+      Assert.Equal("b", sp.Table.Rows(0)("name"))
+      Assert.Equal(New Object() {"y"}, sp.GetFillParams)
+    End Using
+  End Sub
+
+  <Fact>
+  Public Sub Update_Inserts_Changes_Deletes_With_Events()
+    Using cnn As SqlConnection = Db()
+      Dim ta As New cmp_MKBindableTableAdapter(cnn, FillMethod.TableOrView, "Items", UpdateTables:=New List(Of TableNameObject) From {New TableNameObject("Items")})
+      ta.Fill()
+      Dim t As DataTable = ta.Table
+      Dim added As DataRow = t.NewRow()
+      added("name") = "new" : added("cat") = "z"
+      t.Rows.Add(added)
+      t.Select("name = 'b'")(0)("cat") = "changed"
+      t.Select("name = 'c'")(0).Delete()
+      ta.Update()
+      Assert.Equal(1L, Count(cnn, "name = 'new' AND cat = 'z'"))
+      Assert.Equal(CLng(added("id")), cls_MKSQLDataAccess.getScalarValue(cnn, 0, "SELECT id FROM Items WHERE name = 'new'"))
+      Assert.Equal(1L, Count(cnn, "name = 'b' AND cat = 'changed'"))
+      Assert.Equal(0L, Count(cnn, "name = 'c'"))
+    End Using
+  End Sub
+End Class
