@@ -236,7 +236,7 @@ Public Class cls_TSqlEngine
         w.Done(1, 0, 0, doneToken)
         Return True
       End If
-      For Each stmt As String In SplitStatements(Regex.Replace(sql, "\s(SET\s+[A-Z_]+\s+(ON|OFF))\b", ";$1", RegexOptions.IgnoreCase))
+      For Each stmt As String In SplitOutside(Regex.Replace(sql, "\s(SET\s+[A-Z_]+\s+(ON|OFF))\b", ";$1", RegexOptions.IgnoreCase), ";"c)
         Dim s As String = stmt.Trim()
         Dim opt As Match = Regex.Match(s, "^SET\s+(\w+)\s+(ON|OFF)\b\s*", RegexOptions.IgnoreCase)
         While opt.Success
@@ -280,19 +280,19 @@ Public Class cls_TSqlEngine
     End Try
   End Function
 
-  ''' <summary>Splits on semicolons that stand outside quotes and brackets.</summary>
-  Private Shared Function SplitStatements(ByVal sql As String) As List(Of String)
+  ''' <summary>Splits on a separator that stands outside quotes and brackets.</summary>
+  Private Shared Function SplitOutside(ByVal text As String, ByVal separator As Char) As List(Of String)
     Dim parts As New List(Of String)
     Dim sb As New StringBuilder()
     Dim quote As Char = Nothing
-    For Each c As Char In sql
+    For Each c As Char In text
       If quote <> Nothing Then
         If c = quote Then quote = Nothing
       ElseIf c = "'"c OrElse c = """"c Then
         quote = c
       ElseIf c = "["c Then
         quote = "]"c
-      ElseIf c = ";"c Then
+      ElseIf c = separator Then
         parts.Add(sb.ToString()) : sb.Clear() : Continue For
       End If
       sb.Append(c)
@@ -362,19 +362,7 @@ Public Class cls_TSqlEngine
   Private Function ParseArguments(ByVal text As String, ByVal params As Dictionary(Of String, Object)) As List(Of KeyValuePair(Of String, Object))
     Dim args As New List(Of KeyValuePair(Of String, Object))
     If text.Trim() = "" Then Return args
-    Dim sb As New StringBuilder(), quote As Char = Nothing, parts As New List(Of String)
-    For Each c As Char In text
-      If quote <> Nothing Then
-        If c = quote Then quote = Nothing
-      ElseIf c = "'"c Then
-        quote = c
-      ElseIf c = ","c Then
-        parts.Add(sb.ToString()) : sb.Clear() : Continue For
-      End If
-      sb.Append(c)
-    Next
-    parts.Add(sb.ToString())
-    For Each p As String In parts
+    For Each p As String In SplitOutside(text, ","c)
       Dim m As Match = Regex.Match(p, "^\s*(@\w+)\s*=\s*(.*)$", RegexOptions.Singleline)
       Dim expr As String = If(m.Success, m.Groups(2).Value, p)
       expr = Regex.Replace(expr, "\s+OUT(PUT)?\s*$", "", RegexOptions.IgnoreCase)

@@ -19,6 +19,11 @@ Public Class DialogCloser
     Next
   End Sub
 
+  ''' <summary>The control of that name anywhere on the form.</summary>
+  Public Shared Function Find(Of T As Control)(ByVal frm As Form, ByVal name As String) As T
+    Return CType(frm.Controls.Find(name, True)(0), T)
+  End Function
+
   ''' <summary>Shows the form modally and runs the answer once it is open.</summary>
   Public Shared Function ShowDialogAnswered(ByVal frm As Form, ByVal answer As Action(Of Form)) As DialogResult
     AddHandler frm.Shown, Sub() frm.BeginInvoke(answer, frm)

@@ -1,27 +1,23 @@
 Imports System.Data.SQLite
 
 Public Class DialogTests
-  Private Shared Function Find(Of T As Control)(frm As Form, name As String) As T
-    Return CType(frm.Controls.Find(name, True)(0), T)
-  End Function
-
   <Fact>
   Public Sub TextBoxEdit_MemoEdit_Close_And_Dialog_Forms()
     Using closer As New DialogCloser()
       Dim tbe As New frm_TextBoxEdit("Name:", "Enter", "")
       Dim result As DialogResult = DialogCloser.ShowDialogAnswered(tbe,
         Sub(f)
-          Find(Of ctl_MKDXSimpleButton)(f, "btn_OK").PerformClick()   ' empty input is refused
+          DialogCloser.Find(Of ctl_MKDXSimpleButton)(f, "btn_OK").PerformClick()   ' empty input is refused
           Application.DoEvents()
           Assert.True(f.Visible)
-          Find(Of ctl_MKDXTextEdit)(f, "txb_Input").Text = "typed"
-          Find(Of ctl_MKDXSimpleButton)(f, "btn_OK").PerformClick()
+          DialogCloser.Find(Of ctl_MKDXTextEdit)(f, "txb_Input").Text = "typed"
+          DialogCloser.Find(Of ctl_MKDXSimpleButton)(f, "btn_OK").PerformClick()
         End Sub)
       Assert.Equal(DialogResult.OK, result)
       Assert.Equal("typed", tbe.Input)
       Assert.Contains("Please enter a value.", closer.Texts)
       Dim empty As New frm_TextBoxEdit("Name:", "Enter", "", True)
-      Assert.Equal(DialogResult.OK, DialogCloser.ShowDialogAnswered(empty, Sub(f) Find(Of ctl_MKDXSimpleButton)(f, "btn_OK").PerformClick()))
+      Assert.Equal(DialogResult.OK, DialogCloser.ShowDialogAnswered(empty, Sub(f) DialogCloser.Find(Of ctl_MKDXSimpleButton)(f, "btn_OK").PerformClick()))
       Assert.Equal("", empty.Input)
 
       AddHandler Application.Idle, AddressOf CloseMemo
@@ -30,7 +26,7 @@ Public Class DialogTests
       Assert.Equal("a long text", _MemoText)
 
       Dim cls As New frm_Baseform_Close() With {.CloseButtonText = "Done", .CloseButtonResult = DialogResult.Yes}
-      Assert.Equal(DialogResult.Yes, DialogCloser.ShowDialogAnswered(cls, Sub(f) Find(Of ctl_MKDXSimpleButton)(f, "btnClose").PerformClick()))
+      Assert.Equal(DialogResult.Yes, DialogCloser.ShowDialogAnswered(cls, Sub(f) DialogCloser.Find(Of ctl_MKDXSimpleButton)(f, "btnClose").PerformClick()))
       Assert.Equal("Done", cls.CloseButtonText)
 
       Using dlg As New frm_Baseform_Dialog()
@@ -63,8 +59,8 @@ Public Class DialogTests
   Private Shared Sub CloseMemo(sender As Object, e As EventArgs)
     For Each f As Form In Application.OpenForms
       If TypeOf f Is frm_MKDXMemoEdit AndAlso f.Visible Then
-        _MemoText = Find(Of ctl_MKDXMemoEdit)(f, "memo_Main").Text
-        Find(Of ctl_MKDXSimpleButton)(f, "btn_Close").PerformClick()
+        _MemoText = DialogCloser.Find(Of ctl_MKDXMemoEdit)(f, "memo_Main").Text
+        DialogCloser.Find(Of ctl_MKDXSimpleButton)(f, "btn_Close").PerformClick()
         Return
       End If
     Next
@@ -79,9 +75,9 @@ Public Class DialogTests
       Assert.Equal("Please wait (3 of 10) copying", frm.LabelText)
       frm.CurrentValue = 4
       Assert.Equal(4, frm.CurrentValue)
-      Find(Of ctl_MKDXSimpleButton)(frm, "btn_Cancel").PerformClick()
+      DialogCloser.Find(Of ctl_MKDXSimpleButton)(frm, "btn_Cancel").PerformClick()
       Assert.True(frm.UserCancel)
-      Find(Of ctl_MKDXSimpleButton)(frm, "btn_Hide").PerformClick()
+      DialogCloser.Find(Of ctl_MKDXSimpleButton)(frm, "btn_Hide").PerformClick()
       Assert.False(frm.Visible)
       Assert.True(frm._ForceHide)
     End Using

@@ -1,8 +1,4 @@
 Public Class HelpLinkerTests
-  Private Shared Function Find(Of T As Control)(frm As Form, name As String) As T
-    Return CType(frm.Controls.Find(name, True)(0), T)
-  End Function
-
   Private Shared Function OnDisk(path As String) As Xml.XmlDocument
     Dim doc As New Xml.XmlDocument()
     doc.Load(path)
@@ -12,8 +8,8 @@ Public Class HelpLinkerTests
   Private Shared Sub AnswerNewHelp(sender As Object, e As EventArgs)
     For Each f As Form In Application.OpenForms
       If TypeOf f Is frm_DDNewHelp AndAlso f.Visible Then
-        Find(Of ctl_MKDXTextEdit)(f, "ddtbURL").Text = "http://localhost/help/"
-        Find(Of ctl_MKDXSimpleButton)(f, "ddbOK").PerformClick()
+        DialogCloser.Find(Of ctl_MKDXTextEdit)(f, "ddtbURL").Text = "http://localhost/help/"
+        DialogCloser.Find(Of ctl_MKDXSimpleButton)(f, "ddbOK").PerformClick()
         Return
       End If
     Next
@@ -35,35 +31,35 @@ Public Class HelpLinkerTests
         Assert.True(File.Exists(map))   ' created by CreateMapFile
         frm.Show()
         Application.DoEvents()
-        Dim formTopic = Find(Of ctl_MKDXLookupEdit)(frm, "ddcbForm_Topic")
-        Dim ctlTopic = Find(Of ctl_MKDXLookupEdit)(frm, "ddcbFormControl_Topic")
+        Dim formTopic = DialogCloser.Find(Of ctl_MKDXLookupEdit)(frm, "ddcbForm_Topic")
+        Dim ctlTopic = DialogCloser.Find(Of ctl_MKDXLookupEdit)(frm, "ddcbFormControl_Topic")
 
         formTopic.EditValue = "intro.htm"
-        Find(Of ctl_MKDXTextEdit)(frm, "ddtbForm_Anker").Text = "sec1"
-        Find(Of ctl_MKDXSimpleButton)(frm, "ddbForm_Add").PerformClick()
+        DialogCloser.Find(Of ctl_MKDXTextEdit)(frm, "ddtbForm_Anker").Text = "sec1"
+        DialogCloser.Find(Of ctl_MKDXSimpleButton)(frm, "ddbForm_Add").PerformClick()
         Assert.Contains("Verknüpfung erfolgreich hinzugefügt.", closer.Texts)
         Assert.Equal("intro.htm#sec1", cls_MKHelp.GetTopic("frm_A"))
-        Assert.Equal("Ändern", Find(Of ctl_MKDXSimpleButton)(frm, "ddbForm_Add").Text)
+        Assert.Equal("Ändern", DialogCloser.Find(Of ctl_MKDXSimpleButton)(frm, "ddbForm_Add").Text)
 
         formTopic.EditValue = "page.htm"
-        Find(Of ctl_MKDXSimpleButton)(frm, "ddbForm_Add").PerformClick()
+        DialogCloser.Find(Of ctl_MKDXSimpleButton)(frm, "ddbForm_Add").PerformClick()
         Assert.Contains("Verknüpfung erfolgreich geändert.", closer.Texts)
         Assert.Equal("page.htm", OnDisk(map).SelectSingleNode("doc/entry[form='frm_A']/topic").InnerText)
 
         ctlTopic.EditValue = "intro.htm"
-        Find(Of ctl_MKDXSimpleButton)(frm, "ddbFormControl_Add").PerformClick()
+        DialogCloser.Find(Of ctl_MKDXSimpleButton)(frm, "ddbFormControl_Add").PerformClick()
         Assert.Equal("intro.htm", OnDisk(map).SelectSingleNode("doc/entry[control='btn_B']/topic").InnerText)
         ctlTopic.EditValue = "page.htm"
-        Find(Of ctl_MKDXSimpleButton)(frm, "ddbFormControl_Add").PerformClick()
+        DialogCloser.Find(Of ctl_MKDXSimpleButton)(frm, "ddbFormControl_Add").PerformClick()
         Assert.Equal("page.htm", OnDisk(map).SelectSingleNode("doc/entry[control='btn_B']/topic").InnerText)
-        Find(Of ctl_MKDXSimpleButton)(frm, "ddbFormControl_Del").PerformClick()
+        DialogCloser.Find(Of ctl_MKDXSimpleButton)(frm, "ddbFormControl_Del").PerformClick()
         Assert.Null(OnDisk(map).SelectSingleNode("doc/entry[control='btn_B']"))
-        Find(Of ctl_MKDXSimpleButton)(frm, "ddbForm_Del").PerformClick()
+        DialogCloser.Find(Of ctl_MKDXSimpleButton)(frm, "ddbForm_Del").PerformClick()
         Assert.Contains("Verknüpfung erfolgreich gelöscht.", closer.Texts)
         Assert.Equal(0, OnDisk(map).GetElementsByTagName("entry").Count)
 
         AddHandler Application.Idle, AddressOf AnswerNewHelp
-        Find(Of ctl_MKDXSimpleButton)(frm, "ddbGrundeinstellungen").PerformClick()
+        DialogCloser.Find(Of ctl_MKDXSimpleButton)(frm, "ddbGrundeinstellungen").PerformClick()
         RemoveHandler Application.Idle, AddressOf AnswerNewHelp
         Dim saved As Xml.XmlDocument = OnDisk(map)
         Assert.Equal(Path.Combine(dir, "help.chm"), saved.SelectSingleNode("doc/chm").InnerText)
