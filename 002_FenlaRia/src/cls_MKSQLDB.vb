@@ -258,23 +258,36 @@ Public NotInheritable Class cls_MKSQLDB
     ''' Asks for a user and a password in frm_MKGenericLogin; True and the entered values on OK.
     ''' </summary>
     Public Shared Function getGenericLogin(Caption As String, UserCaption As String, PwdCaption As String, EnableUserEdit As Boolean, ByRef UserName As String, ByRef UserPwd As String) As Boolean
-        Using frm As New frm_MKGenericLogin
-            frm.Text = Caption : frm.lbl_User.Text = UserCaption : frm.lbl_Pass.Text = PwdCaption
-            frm.txb_User.Text = UserName : frm.txb_User.Enabled = EnableUserEdit
-            frm.btn_OK.DialogResult = DialogResult.OK : frm.btn_Cancel.DialogResult = DialogResult.Cancel
-            If frm.ShowDialog() <> DialogResult.OK Then Return False
-            UserName = frm.txb_User.Text : UserPwd = frm.txb_Pass.Text
-            Return True
-        End Using
+        Try
+            Using frm As New frm_MKGenericLogin
+                frm.Text = Caption
+                frm.lbl_User.Text = UserCaption
+                frm.lbl_Pass.Text = PwdCaption
+                frm.txb_User.Text = UserName
+                frm.txb_User.Enabled = EnableUserEdit
+                frm.btn_OK.DialogResult = DialogResult.OK
+                frm.btn_Cancel.DialogResult = DialogResult.Cancel
+                If frm.ShowDialog() <> DialogResult.OK Then Return False
+                UserName = frm.txb_User.Text
+                UserPwd = frm.txb_Pass.Text
+                Return True
+            End Using
+        Catch
+            Return False
+        End Try
     End Function
     Public Shared Function ChangeCurrentUserPassword(cnn As SqlClient.SqlConnection) As Boolean
-        Return ChangeUserPassword(cnn, New SqlClient.SqlConnectionStringBuilder(cnn.ConnectionString).UserID)
+        Try
+            Return ChangeUserPassword(cnn, New SqlClient.SqlConnectionStringBuilder(cnn.ConnectionString).UserID)
+        Catch
+            Return False
+        End Try
     End Function
     Public Shared Function ChangeUserPassword(cnn As SqlClient.SqlConnection, LoginName As String) As Boolean
         Dim Password As String = ""
         Try
             If Not getGenericLogin("Change password", "Login:", "New password:", False, LoginName, Password) Then Return False
-            Return FireProcedure(cnn, 0, "EXEC sp_password NULL, " & getSQLParameter(Password, LoginName))
+            Return FireStoredProcedure(cnn, 0, "sp_password", DBNull.Value, Password, LoginName)
         Catch
             Return False
         End Try
@@ -285,13 +298,21 @@ Public NotInheritable Class cls_MKSQLDB
     Public Shared Sub ChangeUserRole(cnn As SqlClient.SqlConnection, LoginName As String, Hinweis As String)
         Dim RoleName As String = ""
         Try
-            If getGenericLogin(Hinweis, "User:", "Role:", False, LoginName, RoleName) Then FireProcedure(cnn, 0, "EXEC sp_addrolemember " & getSQLParameter(RoleName, LoginName))
+            If getGenericLogin(Hinweis, "User:", "Role:", False, LoginName, RoleName) Then
+                FireStoredProcedure(cnn, 0, "sp_addrolemember", RoleName, LoginName)
+            End If
         Catch
         End Try
     End Sub
     Public Shared Sub AddServerLoginGUI(cnn As SqlClient.SqlConnection)
-        Dim LoginName As String = "", Password As String = ""
-        If getGenericLogin("Add login", "Login:", "Password:", True, LoginName, Password) Then AddServerLogin(cnn, LoginName, Password)
+        Dim LoginName As String = ""
+        Dim Password As String = ""
+        Try
+            If getGenericLogin("Add login", "Login:", "Password:", True, LoginName, Password) Then
+                AddServerLogin(cnn, LoginName, Password)
+            End If
+        Catch
+        End Try
     End Sub
 #End Region
 

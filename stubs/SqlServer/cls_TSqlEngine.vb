@@ -41,7 +41,8 @@ Public Class cls_TSqlEngine
     "CREATE VIEW IF NOT EXISTS sysmembers AS SELECT memberuid, groupuid FROM sys_members",
     "INSERT OR IGNORE INTO sys_logins VALUES ('sa', 'sa', 0)",
     "INSERT INTO sys_srvrolemembers SELECT 'sa', 'sysadmin' WHERE NOT EXISTS (SELECT 1 FROM sys_srvrolemembers WHERE login = 'sa')",
-    "INSERT OR IGNORE INTO sys_users (name, issqluser, isntuser, isntgroup, issqlrole, isapprole) VALUES ('public', 0, 0, 0, 1, 0), ('db_owner', 0, 0, 0, 1, 0), ('db_datareader', 0, 0, 0, 1, 0), ('db_datawriter', 0, 0, 0, 1, 0), ('db_ddladmin', 0, 0, 0, 1, 0)"}
+    "INSERT OR IGNORE INTO sys_users (name, issqluser, isntuser, isntgroup, issqlrole, isapprole) VALUES ('public', 0, 0, 0, 1, 0), ('db_owner', 0, 0, 0, 1, 0), ('db_datareader', 0, 0, 0, 1, 0), ('db_datawriter', 0, 0, 0, 1, 0), ('db_ddladmin', 0, 0, 0, 1, 0)",
+    "INSERT OR IGNORE INTO sys_procedures (name, kind, params) VALUES ('sp_password', 'P', '@old|nvarchar(128)|0' || char(10) || '@new|nvarchar(128)|0' || char(10) || '@loginame|nvarchar(128)|0'), ('sp_addrolemember', 'P', '@rolename|nvarchar(128)|0' || char(10) || '@membername|nvarchar(128)|0')"}
 
   ''' <summary>Creates the stand-in's own tables in a new or existing database file.</summary>
   Public Shared Sub EnsureCatalog(ByVal databasePath As String)

@@ -92,10 +92,11 @@ Public Class SqlDBTests
       Assert.True(ok)
       Assert.Equal("typed", user)
       Assert.Equal("pw", pwd)
-      Answered(Nothing, Nothing, Sub() ok = cls_MKSQLDB.getGenericLogin("Login", "Name:", "Secret:", False, user, pwd))
-      Assert.False(ok)
 
       Answered("dora", "pw0", Sub() cls_MKSQLDB.AddServerLoginGUI(cnn))
+      Assert.Equal(1L, cls_MKSQLDataAccess.getScalarValue(cnn, 0, "SELECT COUNT(*) FROM sys_logins WHERE name = 'dora' AND password = 'pw0'"))
+      Answered(Nothing, Nothing, Sub() ok = cls_MKSQLDB.ChangeUserPassword(cnn, "dora"))
+      Assert.False(ok)
       Assert.Equal(1L, cls_MKSQLDataAccess.getScalarValue(cnn, 0, "SELECT COUNT(*) FROM sys_logins WHERE name = 'dora' AND password = 'pw0'"))
       Answered(Nothing, "pw9", Sub() ok = cls_MKSQLDB.ChangeUserPassword(cnn, "dora"))
       Assert.True(ok)
