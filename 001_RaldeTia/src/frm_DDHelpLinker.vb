@@ -301,9 +301,9 @@ Public Class frm_DDHelpLinker
             End If
 
             If cls_MKHelp.m_HelpFileLocation IsNot Nothing Then
-                ' A help file path is prefilled only if the file exists on disk.
+                ' The help file's name is prefilled only if the file exists on disk.
                 If System.IO.File.Exists(cls_MKHelp.m_HelpFileLocation) Then
-                    frmChange.ddcmbCHM.EditValue = cls_MKHelp.m_HelpFileLocation
+                    frmChange.ddcmbCHM.EditValue = System.IO.Path.GetFileName(cls_MKHelp.m_HelpFileLocation)
                 End If
             End If
 

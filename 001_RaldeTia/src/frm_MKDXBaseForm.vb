@@ -61,8 +61,8 @@ Public Class frm_MKDXBaseForm
            As Boolean
         ' Command keys are intercepted here, so the matched Alt combinations are forwarded to
         ' OnKeyDown and reported as handled.
-        If (keydata And Keys.Alt) = Keys.Alt AndAlso (keydata And Keys.F2) = Keys.F2 _
-        OrElse (keydata And Keys.Alt) = Keys.Alt AndAlso (keydata And Keys.F1) = Keys.F1 Then
+        If (keydata And Keys.Alt) = Keys.Alt AndAlso (keydata And Keys.KeyCode) = Keys.F2 _
+        OrElse (keydata And Keys.Alt) = Keys.Alt AndAlso (keydata And Keys.KeyCode) = Keys.F1 Then
             Me.OnKeyDown(New KeyEventArgs(CType(keydata, System.Windows.Forms.Keys)))
             Return True
         End If

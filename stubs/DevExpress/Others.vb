@@ -36,9 +36,7 @@ Namespace DevExpress.XtraEditors.Controls
   End Enum
 
   Public Class EditorButton
-    Public ReadOnly Property Kind As ButtonPredefines
     Public Sub New(ByVal kind As ButtonPredefines)
-      Me.Kind = kind
     End Sub
   End Class
 
@@ -147,18 +145,12 @@ Namespace DevExpress.XtraBars
     End Sub
   End Class
 
-  ''' <summary>A context menu shown at a point.</summary>
   Public Class PopupMenu
     Inherits Component
-    Public Property Manager As BarManager
-    Public ReadOnly Property Menu As New ContextMenuStrip
     Public Sub New()
     End Sub
     Public Sub New(ByVal container As IContainer)
       container.Add(Me)
-    End Sub
-    Public Sub ShowPopup(ByVal pt As Point)
-      Menu.Show(pt)
     End Sub
   End Class
 End Namespace
@@ -172,7 +164,6 @@ End Namespace
 Namespace DevExpress.XtraBars.Docking2010
   Public Class DocumentManager
     Inherits Component
-    Public Property MdiParent As Form
     Public Sub New()
     End Sub
     Public Sub New(ByVal container As IContainer)
@@ -182,25 +173,12 @@ Namespace DevExpress.XtraBars.Docking2010
 End Namespace
 
 Namespace DevExpress.XtraSplashScreen
-  ''' <summary>Shows a form of the given type as a splash window while work goes on.</summary>
+  ''' <summary>Takes what RaldeTia's wrapper hands on; nothing in the project shows a splash window.</summary>
   Public Class SplashScreenManager
     Inherits Component
-    Private ReadOnly _ParentForm As Form
-    Private ReadOnly _SplashFormType As Type
-    Private _Splash As Form
     Public Sub New()
     End Sub
     Public Sub New(ByVal parentForm As Form, ByVal splashFormType As Type, ByVal useFadeIn As Boolean, ByVal useFadeOut As Boolean)
-      _ParentForm = parentForm
-      _SplashFormType = splashFormType
-    End Sub
-    Public Sub ShowWaitForm()
-      If _SplashFormType Is Nothing Then Return
-      _Splash = CType(Activator.CreateInstance(_SplashFormType), Form)
-      _Splash.Show(_ParentForm)
-    End Sub
-    Public Sub CloseWaitForm()
-      If _Splash IsNot Nothing Then _Splash.Close() : _Splash = Nothing
     End Sub
   End Class
 End Namespace

@@ -53,18 +53,13 @@ Namespace DevExpress.Utils
     End Function
   End Class
 
-  ''' <summary>Shows the SuperTip of the controls it serves as a plain tooltip.</summary>
+  ''' <summary>A plain component; it shows no tooltips.</summary>
   Public Class DefaultToolTipController
     Inherits Component
-    Public ReadOnly Property DefaultController As New ToolTip
   End Class
 
   Public Class AppearanceOptions
     Public Property UseBackColor As Boolean
-    Public Property UseFont As Boolean
-    Public Property UseForeColor As Boolean
-    Public Property UseTextOptions As Boolean
-    Public Property UseImage As Boolean
   End Class
 
   Public Class TextOptions
@@ -79,7 +74,7 @@ Namespace DevExpress.Utils
     NoWrap = 2
   End Enum
 
-  ''' <summary>Colours and font of a control part; the owning stand-in applies them.</summary>
+  ''' <summary>Colours and font of a control part, kept as they are set; nothing applies them.</summary>
   Public Class AppearanceObject
     Public Property BackColor As Color = Color.Empty
     Public Property BackColor2 As Color = Color.Empty

@@ -130,11 +130,21 @@ Namespace DevExpress.XtraEditors
     End Sub
   End Class
 
+  ''' <summary>A click sets EditValue, as code does.</summary>
   Public Class CheckEdit
     Inherits CheckBox
     Public Event EditValueChanged As EventHandler
     Public Overridable Property SuperTip As SuperToolTip
     Public ReadOnly Property Properties As New RepositoryItemCheckEdit(Me)
+
+    Public Sub New()
+      AutoCheck = False
+    End Sub
+
+    Protected Overrides Sub OnClick(ByVal e As EventArgs)
+      EditValue = Not Checked
+      MyBase.OnClick(e)
+    End Sub
 
     <Bindable(True)>
     Public Overridable Property EditValue As Object
@@ -154,7 +164,8 @@ Namespace DevExpress.XtraEditors
 
   ''' <summary>
   ''' A drop-down list over Properties.DataSource; EditValue is the ValueMember of the chosen row,
-  ''' or a value set from code that no row holds.
+  ''' or a value set from code that no row holds, and Nothing until one of them is given. Each
+  ''' lookup keeps its own position in the list.
   ''' </summary>
   Public Class LookUpEdit
     Inherits ComboBox
@@ -178,12 +189,23 @@ Namespace DevExpress.XtraEditors
       Set(value As Object)
         If Object.Equals(_EditValue, value) Then Return
         _EditValue = value
-        _Setting = True
-        If value Is Nothing OrElse IsDBNull(value) Then MyBase.SelectedIndex = -1 Else SelectedValue = value
-        _Setting = False
+        SetList(Nothing)
         RaiseEvent EditValueChanged(Me, EventArgs.Empty)
       End Set
     End Property
+
+    ''' <summary>Makes the change to the list, if one is given, and shows the row of EditValue without choosing one.</summary>
+    Friend Sub SetList(ByVal change As Action)
+      Dim setting As Boolean = _Setting
+      _Setting = True
+      If change IsNot Nothing Then change()
+      If _EditValue Is Nothing OrElse IsDBNull(_EditValue) OrElse ValueMember = "" Then MyBase.SelectedIndex = -1 Else SelectedValue = _EditValue
+      _Setting = setting
+    End Sub
+
+    Protected Overrides Sub OnBindingContextChanged(ByVal e As EventArgs)
+      SetList(Sub() MyBase.OnBindingContextChanged(e))
+    End Sub
 
     Protected Overrides Sub OnSelectedValueChanged(ByVal e As EventArgs)
       MyBase.OnSelectedValueChanged(e)
@@ -235,11 +257,26 @@ Namespace DevExpress.XtraEditors
     Public Overridable Property SuperTip As SuperToolTip
   End Class
 
+  ''' <summary>Sizes itself to its text unless AutoSizeMode is None.</summary>
   Public Class LabelControl
     Inherits Label
+    Private _AutoSizeMode As LabelAutoSizeMode
     Public Overridable Property SuperTip As SuperToolTip
     Public ReadOnly Property Appearance As New AppearanceObject
+
+    Public Sub New()
+      AutoSize = True
+    End Sub
+
     Public Property AutoSizeMode As LabelAutoSizeMode
+      Get
+        Return _AutoSizeMode
+      End Get
+      Set(value As LabelAutoSizeMode)
+        _AutoSizeMode = value
+        AutoSize = value <> LabelAutoSizeMode.None
+      End Set
+    End Property
   End Class
 
   Public Enum LabelAutoSizeMode
@@ -569,17 +606,20 @@ Namespace DevExpress.XtraEditors.Repository
     Public Sub New(ByVal owner As Control)
       MyBase.New(owner)
     End Sub
-    Private ReadOnly Property Combo As ComboBox
+    Private ReadOnly Property Combo As LookUpEdit
       Get
-        Return CType(Owner, ComboBox)
+        Return CType(Owner, LookUpEdit)
       End Get
     End Property
+    Private _DataSource As Object
+    ''' <summary>The edit lists it through a BindingSource of its own, for a position of its own.</summary>
     Public Property DataSource As Object
       Get
-        Return Combo.DataSource
+        Return _DataSource
       End Get
       Set(value As Object)
-        Combo.DataSource = value
+        _DataSource = value
+        Combo.SetList(Sub() Combo.DataSource = If(value Is Nothing, Nothing, New BindingSource(value, "")))
       End Set
     End Property
     Public Property DisplayMember As String
@@ -587,7 +627,7 @@ Namespace DevExpress.XtraEditors.Repository
         Return Combo.DisplayMember
       End Get
       Set(value As String)
-        Combo.DisplayMember = value
+        Combo.SetList(Sub() Combo.DisplayMember = value)
       End Set
     End Property
     Public Property ShowHeader As Boolean = True
@@ -600,7 +640,7 @@ Namespace DevExpress.XtraEditors.Repository
         Return Combo.ValueMember
       End Get
       Set(value As String)
-        Combo.ValueMember = value
+        Combo.SetList(Sub() Combo.ValueMember = value)
       End Set
     End Property
     ''' <summary>The index of the first data source row whose field holds the value, else -1.</summary>

@@ -38,12 +38,33 @@ Namespace DevExpress.XtraGrid
     End Sub
   End Class
 
+  ''' <summary>Shows the rows of its main view, narrowed by that view's filter, and its columns.</summary>
   Public Class GridControl
     Inherits DataGridView
     Public Event ViewRemoved As ViewOperationEventHandler
     Public Event Load As EventHandler
     Public ReadOnly Property Views As ViewCollection
     Public Property MainView As BaseView
+    Private _DataSource As Object
+
+    Public Shadows Property DataSource As Object
+      Get
+        Return _DataSource
+      End Get
+      Set(value As Object)
+        _DataSource = value
+        ShowRows()
+      End Set
+    End Property
+
+    Friend Sub ShowRows()
+      MyBase.DataSource = If(_DataSource Is Nothing, Nothing, CType(MainView, ColumnView).FilteredRows())
+    End Sub
+
+    Protected Overrides Sub OnDataBindingComplete(ByVal e As DataGridViewBindingCompleteEventArgs)
+      CType(MainView, ColumnView).ShowColumns()
+      MyBase.OnDataBindingComplete(e)
+    End Sub
 
     Public Sub New()
       Views = New ViewCollection(Me)
@@ -74,12 +95,34 @@ End Namespace
 
 Namespace DevExpress.XtraGrid.Columns
   Public Class GridColumn
+    Private _Visible As Boolean = True
+    Private _Width As Integer = 75
+    ''' <summary>The view whose grid shows the column's visibility and width.</summary>
+    Friend View As ColumnView
     Public Property FieldName As String = ""
     Public Property Caption As String = ""
-    Public Property Visible As Boolean = True
     Public Property VisibleIndex As Integer = -1
-    Public Property Width As Integer = 75
     Public Property GroupIndex As Integer = -1
+
+    Public Property Visible As Boolean
+      Get
+        Return _Visible
+      End Get
+      Set(value As Boolean)
+        _Visible = value
+        If View IsNot Nothing Then View.ShowColumns()
+      End Set
+    End Property
+
+    Public Property Width As Integer
+      Get
+        Return _Width
+      End Get
+      Set(value As Integer)
+        _Width = value
+        If View IsNot Nothing Then View.ShowColumns()
+      End Set
+    End Property
   End Class
 
   Public Class GridColumnCollection
@@ -121,19 +164,55 @@ Namespace DevExpress.XtraGrid.Views.Base
       Get
         If _Columns.Count = 0 AndAlso GridControl.DataSource IsNot Nothing Then
           For Each pd As PropertyDescriptor In ListBindingHelper.GetListItemProperties(GridControl.DataSource)
-            _Columns.AddField(pd.Name)
+            _Columns.AddField(pd.Name).View = Me
           Next
         End If
         Return _Columns
       End Get
     End Property
+    Private _ActiveFilterEnabled As Boolean = True
+    Private _ActiveFilterString As String = ""
+
     <Utils.Serializing.XtraSerializableProperty()>
-    Public Property ActiveFilterEnabled As Boolean = True
+    Public Property ActiveFilterEnabled As Boolean
+      Get
+        Return _ActiveFilterEnabled
+      End Get
+      Set(value As Boolean)
+        _ActiveFilterEnabled = value
+        GridControl.ShowRows()
+      End Set
+    End Property
+
     <Utils.Serializing.XtraSerializableProperty()>
-    Public Property ActiveFilterString As String = ""
+    Public Property ActiveFilterString As String
+      Get
+        Return _ActiveFilterString
+      End Get
+      Set(value As String)
+        _ActiveFilterString = value
+        GridControl.ShowRows()
+      End Set
+    End Property
+
+    ''' <summary>The rows the grid shows, in its order.</summary>
+    Protected Function DataRows() As IList
+      Return If(TryCast(CType(GridControl, DataGridView).DataSource, IList), New ArrayList)
+    End Function
+
+    ''' <summary>The grid's columns take the visibility and width of the view's columns.</summary>
+    Friend Sub ShowColumns()
+      For Each c As DataGridViewColumn In GridControl.Columns
+        Dim gc As GridColumn = Columns.Item(c.DataPropertyName)
+        If gc IsNot Nothing Then
+          c.Visible = gc.Visible
+          c.Width = gc.Width
+        End If
+      Next
+    End Sub
 
     ''' <summary>The data rows in data source order, filtered by ActiveFilterString when enabled.</summary>
-    Protected Function DataRows() As IList
+    Friend Function FilteredRows() As IList
       Dim src As Object = GridControl.DataSource
       Dim list As IList = If(TypeOf src Is IListSource, CType(src, IListSource).GetList(), TryCast(src, IList))
       If TypeOf list Is DataView AndAlso ActiveFilterEnabled AndAlso ActiveFilterString <> "" Then
@@ -160,7 +239,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
   Public Class GridOptionsView
     Public Property ShowGroupPanel As Boolean = True
     Public Property ShowFooter As Boolean
-    Public Property ShowAutoFilterRow As Boolean
   End Class
 
   ''' <summary>

@@ -48,6 +48,7 @@ Public Class BaseFormTests
 
       Dim msg As New Message()
       Assert.True(Invoke(frm, GetType(frm_MKDXBaseForm), "ProcessCmdKey", msg, Keys.Alt Or Keys.F2))
+      Assert.False(Invoke(frm, GetType(frm_MKDXBaseForm), "ProcessCmdKey", msg, Keys.Alt Or Keys.F4))
       Application.DoEvents()
       Assert.Contains("frm_Main", closer.Texts)
 

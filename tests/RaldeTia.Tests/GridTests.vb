@@ -61,6 +61,11 @@ Public Class GridTests
       Assert.Equal(Cursors.Hand, grid.Cursor)
       grid.ShowHandInColumns(gv, {"Name"}, New MouseEventArgs(MouseButtons.None, 0, header.X + 5, header.Y + 3, 0))
       Assert.Equal(Cursors.Default, grid.Cursor)
+
+      gv.ActiveFilterString = "Cat = 'odd'"
+      grid.ClearSelection()
+      grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("Name").Value) = "n3").Selected = True
+      Assert.Equal(New Object() {dt.Rows(3)}, ctl_MKDXGrid.GetGridViewSelectedDataRows(gv).ToArray())
     End Using
   End Sub
 

@@ -33,6 +33,8 @@ Public Class HelpLinkerTests
         Application.DoEvents()
         Dim formTopic = DialogCloser.Find(Of ctl_MKDXLookupEdit)(frm, "ddcbForm_Topic")
         Dim ctlTopic = DialogCloser.Find(Of ctl_MKDXLookupEdit)(frm, "ddcbFormControl_Topic")
+        DialogCloser.Find(Of ctl_MKDXSimpleButton)(frm, "ddbForm_Add").PerformClick()
+        Assert.Contains("Kein Topic gewählt, Abbruch.", closer.Texts)
 
         formTopic.EditValue = "intro.htm"
         DialogCloser.Find(Of ctl_MKDXTextEdit)(frm, "ddtbForm_Anker").Text = "sec1"
@@ -62,7 +64,7 @@ Public Class HelpLinkerTests
         DialogCloser.Find(Of ctl_MKDXSimpleButton)(frm, "ddbGrundeinstellungen").PerformClick()
         RemoveHandler Application.Idle, AddressOf AnswerNewHelp
         Dim saved As Xml.XmlDocument = OnDisk(map)
-        Assert.Equal(Path.Combine(dir, "help.chm"), saved.SelectSingleNode("doc/chm").InnerText)
+        Assert.Equal("help.chm", saved.SelectSingleNode("doc/chm").InnerText)
         Assert.Equal("http://localhost/help/", saved.SelectSingleNode("doc/web").InnerText)
       End Using
     Finally
