@@ -348,6 +348,8 @@ Public Class ctl_MKDXGrid
             If ColumnFields.Contains(hitInfo.Column.FieldName) Then
                 ' Mauszeiger als Hand
                 gridView.GridControl.Cursor = Cursors.Hand
+            ElseIf gridView.GridControl.Cursor = Cursors.Hand Then
+                gridView.GridControl.Cursor = Cursors.Default
             End If
         ElseIf gridView.GridControl.Cursor = Cursors.Hand Then
             gridView.GridControl.Cursor = Cursors.Default
