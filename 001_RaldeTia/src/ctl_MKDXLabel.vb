@@ -152,42 +152,52 @@ Public Class ctl_MKDXLabel
             If _MKBoundControl1.MKEditValue_Different Then
                 ' The new font keeps family and size but replaces every other style, so italic or
                 ' underline is dropped.
-                Font = New Font(Font.FontFamily, Font.Size, FontStyle.Bold)
+                SetMKFontStyle(FontStyle.Bold)
                 Exit Sub
             End If
         End If
 
         If Not _MKBoundControl2 Is Nothing Then
             If _MKBoundControl2.MKEditValue_Different Then
-                Font = New Font(Font.FontFamily, Font.Size, FontStyle.Bold)
+                SetMKFontStyle(FontStyle.Bold)
                 Exit Sub
             End If
         End If
 
         If Not _MKBoundControl3 Is Nothing Then
             If _MKBoundControl3.MKEditValue_Different Then
-                Font = New Font(Font.FontFamily, Font.Size, FontStyle.Bold)
+                SetMKFontStyle(FontStyle.Bold)
                 Exit Sub
             End If
         End If
 
         If Not _MKBoundControl4 Is Nothing Then
             If _MKBoundControl4.MKEditValue_Different Then
-                Font = New Font(Font.FontFamily, Font.Size, FontStyle.Bold)
+                SetMKFontStyle(FontStyle.Bold)
                 Exit Sub
             End If
         End If
 
         If Not _MKBoundControl5 Is Nothing Then
             If _MKBoundControl5.MKEditValue_Different Then
-                Font = New Font(Font.FontFamily, Font.Size, FontStyle.Bold)
+                SetMKFontStyle(FontStyle.Bold)
                 Exit Sub
             End If
         End If
 
         ' This is reached only when no bound editor differs, and it resets the style to Regular.
-        Font = New Font(Font.FontFamily, Font.Size)
+        SetMKFontStyle(FontStyle.Regular)
 
+    End Sub
+
+    Private _MKCreatedFont As Font = Nothing
+
+    Private Sub SetMKFontStyle(style As FontStyle)
+        If Font.Style = style Then Exit Sub
+        Dim oldFont As Font = _MKCreatedFont
+        _MKCreatedFont = New Font(Font.FontFamily, Font.Size, style)
+        Font = _MKCreatedFont
+        If oldFont IsNot Nothing Then oldFont.Dispose()
     End Sub
 
 #End Region
