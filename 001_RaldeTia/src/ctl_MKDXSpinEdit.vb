@@ -95,7 +95,7 @@ Imports DevExpress.XtraEditors
 
 			ElseIf cls_MKTypeConverter.IsNullNothingOrEmpty(EditValue) AndAlso cls_MKTypeConverter.IsNullNothingOrEmpty(MKEditValue_Compare) Then
 
-				Return True
+				Return False
 
 			Else
 				' Both values are converted to Decimal, so numeric types holding the same amount
