@@ -70,9 +70,17 @@ Imports FenlaRia
             End If
             _sem_SuperTip = False
             ' Always False while comparison is disabled.
-            Return MKEnable_EditValue_Compare AndAlso EditValue <> MKEditValue_Compare
+            Return MKEnable_EditValue_Compare AndAlso Values_Differ(EditValue, MKEditValue_Compare)
         End Get
     End Property
+
+    Private Shared Function Values_Differ(Value1 As Object, Value2 As Object) As Boolean
+        Try
+            Return CBool(Value1 <> Value2)
+        Catch ex As InvalidCastException
+            Return Not Object.Equals(Value1, Value2)
+        End Try
+    End Function
 
     Private Sub Check_Compare()
         RaiseEvent E_MKEditValue_Compare(Me, New EventArgs)

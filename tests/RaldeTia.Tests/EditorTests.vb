@@ -34,6 +34,9 @@ Public Class EditorTests
       Assert.True(IsBold(lbl))
       spin.EditValue = 5
       Assert.False(IsBold(lbl))
+      te.EditValue = DBNull.Value
+      Assert.True(IsBold(lbl))   ' a database null differs from the text
+      te.EditValue = "abc"
 
       te.MKEnable_EditValue_Compare = False
       Assert.Same(outside, te.SuperTip)
