@@ -291,7 +291,7 @@ Public Class frm_DDHelpLinker
     Private Sub ddbGrundeinstellungen_Click(sender As Object, e As EventArgs) Handles ddbGrundeinstellungen.Click
         Dim frmChange As New frm_DDNewHelp
         If frmChange.Init Then
-            If cls_MKHelp.m_XMLMappings IsNot Nothing Then
+            If cls_MKHelp.m_XMLMappings IsNot Nothing AndAlso cls_MKHelp.m_XMLMappings.SelectSingleNode("doc") IsNot Nothing Then
                 ' The URL is prefilled only when the map's doc node holds a non-empty web value.
                 If cls_MKHelp.getXMLDataValue(cls_MKHelp.m_XMLMappings.SelectSingleNode("doc"), "web") IsNot Nothing Then
                     If cls_MKHelp.getXMLDataValue(cls_MKHelp.m_XMLMappings.SelectSingleNode("doc"), "web") <> "" Then

@@ -152,6 +152,7 @@ Public Class cls_MKHelp
     ''' </summary>
     Public Shared Function UseWebHelp(bUseWebHelp) As Boolean
         If m_XMLMappings Is Nothing Then Return False
+        If m_XMLMappings.SelectSingleNode("doc") Is Nothing Then Return False
         If getXMLDataValue(m_XMLMappings.SelectSingleNode("doc"), "web") Is Nothing Then Return False
         If getXMLDataValue(m_XMLMappings.SelectSingleNode("doc"), "web") = "" Then Return False
 
@@ -215,7 +216,7 @@ Public Class cls_MKHelp
         Dim mc As MatchCollection = rePattern.Matches(sHelpContent)
 
         If mc.Count > 0 Then
-            ReDim asRes(mc.Count)
+            ReDim asRes(mc.Count - 1)
             For i = 0 To mc.Count - 1
                 asRes(i) = mc(i).Groups(1).ToString
             Next
@@ -291,7 +292,7 @@ Public Class cls_MKHelp
                             Dim nAnchor_Txt As Xml.XmlNode = m_XMLMappings.CreateNode(Xml.XmlNodeType.Text, "", "")
                             nAnchor_Txt.Value = sAnker
                             nAnchor_Root.AppendChild(nAnchor_Txt)
-                            nctlLst.ReplaceChild(nAnchor_Root, nctlLst.SelectSingleNode("anchor"))
+                            If nctlLst.SelectSingleNode("anchor") Is Nothing Then nctlLst.AppendChild(nAnchor_Root) Else nctlLst.ReplaceChild(nAnchor_Root, nctlLst.SelectSingleNode("anchor"))
 
                             m_XMLMappings.Save(m_XMLMapFileLocation)
                             Return True
@@ -365,6 +366,7 @@ Public Class cls_MKHelp
                         End If
                         Help.ShowHelp(Nothing, m_WebHelpLocation & "index.html")
                     End If
+                    Exit Sub
                 End If
 
                 Dim sTopic As String = GetTopic(sFormName, sControlName)

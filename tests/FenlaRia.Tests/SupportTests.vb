@@ -115,6 +115,15 @@ Public Class SupportTests
     Dim docs() As String = cls_MKHelp.GetHTMLDocuments()
     Assert.Equal("intro.htm", docs(0))
     Assert.Equal("page_2.html", docs(1))
+    Assert.Equal(2, docs.Length)
+
+    File.WriteAllText(Path.Combine(dir, "old.xml"), "<doc><entry><form>frm_C</form><control></control><topic>t.htm</topic></entry></doc>")
+    cls_MKHelp.InitHelp(Nothing, Path.Combine(dir, "old.xml"), True)
+    Assert.True(cls_MKHelp.EditMap("frm_C", "", "u.htm", "a1", False))   ' an entry saved without an anchor
+    Assert.Equal("u.htm#a1", cls_MKHelp.GetTopic("frm_C"))
+    File.WriteAllText(Path.Combine(dir, "old.xml"), "not xml")
+    cls_MKHelp.InitHelp(Nothing, Path.Combine(dir, "old.xml"), True)
+    Assert.False(cls_MKHelp.UseWebHelp(True))
 
     cls_MKHelp.m_XMLMapFileLocation = Nothing
     Assert.False(cls_MKHelp.CreateMapFile())
