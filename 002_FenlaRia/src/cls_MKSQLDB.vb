@@ -334,7 +334,7 @@ Public NotInheritable Class cls_MKSQLDB
     End Function
     Public Shared Function IsField(cnn As SqlClient.SqlConnection, sTable As String, sColumn As String) As Boolean
         Try
-            Return NZ(Of Boolean)(getSQLColumnProperty(cnn, sTable, sColumn, "AllowsNull"), False)
+            Return NZ(Of Integer)(getSQLColumnProperty(cnn, sTable, sColumn, "AllowsNull"), -1) <> -1
         Catch
             Return False
         End Try

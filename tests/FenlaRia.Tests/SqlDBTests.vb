@@ -42,7 +42,8 @@ Public Class SqlDBTests
 
       Assert.Equal(1, cls_MKSQLDB.getSQLColumnProperty(cnn, "dbo.Orders", "code", "AllowsNull"))
       Assert.True(cls_MKSQLDB.IsField(cnn, "Orders", "code"))
-      Assert.False(cls_MKSQLDB.IsField(cnn, "Orders", "qty"))
+      Assert.True(cls_MKSQLDB.IsField(cnn, "Orders", "qty"))
+      Assert.False(cls_MKSQLDB.IsField(cnn, "Orders", "nope"))
       Assert.True(cls_MKSQLDB.IsIdentityColumn(cnn, "[dbo].[Orders]", "id"))
       Assert.False(cls_MKSQLDB.IsIdentityColumn(cnn, "Orders", "qty"))
       Assert.Equal(Environment.MachineName, cls_MKSQLDB.ServerName(cnn))
