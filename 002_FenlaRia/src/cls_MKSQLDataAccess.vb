@@ -95,7 +95,7 @@ Public NotInheritable Class cls_MKSQLDataAccess
                     End If
                 End If
             Catch ex As Exception
-
+                Throw ex
             End Try
         Next r
         Return sList.ToArray
