@@ -75,6 +75,7 @@ Public Class cls_MKSQLiteDBSync
         If (_Options And enm_MKSQLiteDBSyncOptions.CreateTables) <> 0 Then Sync_Tables()
         If (_Options And enm_MKSQLiteDBSyncOptions.CreateColumns) <> 0 Then Sync_Columns()
         If (_Options And enm_MKSQLiteDBSyncOptions.CopyContent) <> 0 Then Sync_Content()
+        Return True
     End Function
 
     Function Sync_Tables() As Boolean
@@ -172,14 +173,14 @@ Public Class cls_MKSQLiteDBSync
                             'gather columns of template
                             Dim TemplateColumns As DataTable = cls_MKSQLiteDataAccess.FireProcedureReturnDT( _
                                 TemplateDB_Connection, 0, False, _
-                                "pragma table_info(" & TemplateTableRow("tbl_name") & ")", _
+                                "pragma table_info([" & TemplateTableRow("tbl_name") & "])", _
                                 Nothing, Nothing _
                                )
 
                             'gather columns of working db
                             Dim WorkingColumns As DataTable = cls_MKSQLiteDataAccess.FireProcedureReturnDT( _
                                 WorkingDB_Connection, 0, False, _
-                                "pragma table_info(" & TemplateTableRow("tbl_name") & ")", _
+                                "pragma table_info([" & TemplateTableRow("tbl_name") & "])", _
                                 Nothing, Nothing _
                                )
 
@@ -299,19 +300,19 @@ Public Class cls_MKSQLiteDBSync
                             If TemplateContent.Rows.Count > 0 Then
                                 Dim TemplateColumns As DataTable = cls_MKSQLiteDataAccess.FireProcedureReturnDT( _
                                     TemplateDB_Connection, 0, False, _
-                                    "pragma table_info(" & TemplateTableRow("tbl_name") & ")", _
+                                    "pragma table_info([" & TemplateTableRow("tbl_name") & "])", _
                                     Nothing, Nothing _
                                )
                                 Dim WorkingColumns As DataTable = cls_MKSQLiteDataAccess.FireProcedureReturnDT( _
                                     WorkingDB_Connection, 0, False, _
-                                    "pragma table_info(" & TemplateTableRow("tbl_name") & ")", _
+                                    "pragma table_info([" & TemplateTableRow("tbl_name") & "])", _
                                     Nothing, Nothing _
                                )
 
                                 ' pk holds the column's 1-based position in the primary key. A
                                 ' table with no declared key has no match and its content is
                                 ' skipped.
-                                Dim idRows() As DataRow = TemplateColumns.Select("pk = 1")
+                                Dim idRows() As DataRow = TemplateColumns.Select("pk > 0")
                                 If idRows.Length = 0 Then _SyncLog &= "ERROR: no id column found!" & vbNewLine
                                 If idRows.Length > 1 Then _SyncLog &= "ERROR: multiple id columns!" & vbNewLine
                                 If idRows.Length = 1 Then

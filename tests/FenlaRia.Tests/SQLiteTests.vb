@@ -55,7 +55,8 @@ Public Class SQLiteTests
       For Each s As String In {"CREATE TABLE tbl_A (id INTEGER PRIMARY KEY, Name TEXT, Note TEXT, Flag INTEGER NOT NULL DEFAULT 5)",
                                "CREATE TABLE tbl_New (id INTEGER PRIMARY KEY, x TEXT)",
                                "INSERT INTO tbl_A VALUES (1, 'one', 'tpl', 5)", "INSERT INTO tbl_A VALUES (2, 'two', 'tpl', 5)",
-                               "INSERT INTO tbl_New VALUES (7, 'seven')"}
+                               "INSERT INTO tbl_New VALUES (7, 'seven')",
+                               "CREATE TABLE [tbl Pair] (a INTEGER, b INTEGER, v TEXT, PRIMARY KEY (a, b))", "INSERT INTO [tbl Pair] VALUES (1, 1, 'tpl'), (1, 2, 'tpl')"}
         cls_MKSQLiteDataAccess.FireProcedure(c, 0, s)
       Next
     End Using
@@ -63,10 +64,12 @@ Public Class SQLiteTests
       cls_MKSQLiteDataAccess.FireProcedure(c, 0, "CREATE TABLE tbl_A (id INTEGER PRIMARY KEY, Name TEXT, Note TEXT)")
       cls_MKSQLiteDataAccess.FireProcedure(c, 0, "INSERT INTO tbl_A VALUES (1, 'old', 'mine')")
       cls_MKSQLiteDataAccess.FireProcedure(c, 0, "INSERT INTO tbl_A VALUES (3, 'three', 'mine')")
+      cls_MKSQLiteDataAccess.FireProcedure(c, 0, "CREATE TABLE [tbl Pair] (a INTEGER, b INTEGER, v TEXT, PRIMARY KEY (a, b))")
+      cls_MKSQLiteDataAccess.FireProcedure(c, 0, "INSERT INTO [tbl Pair] VALUES (1, 1, 'mine')")
     End Using
 
     Dim sync As New cls_MKSQLiteDBSync(tpl, work, , {New cls_MKSQLiteDBSync.cls_MKContentSync_BlacklistItem("Note", "TBL_A")})
-    sync.DoSync()
+    Assert.True(sync.DoSync())
 
     Using c As SQLiteConnection = cls_MKSQLiteDataAccess.CreateConnection(work)
       Dim dt As DataTable = cls_MKSQLiteDataAccess.FireProcedureReturnDT(c, 0, False, "SELECT * FROM tbl_A ORDER BY id")
@@ -76,10 +79,12 @@ Public Class SQLiteTests
       Assert.Equal("tpl", dt.Rows(1)("Note"))      ' inserted rows copy every column
       Assert.Equal(5L, dt.Rows(2)("Flag"))         ' the new column's default is written into old rows
       Assert.Equal("seven", cls_MKSQLiteDataAccess.FireProcedureReturnScalar(c, 0, "SELECT x FROM tbl_New WHERE id = 7"))
+      Assert.Equal("1 1 mine", cls_MKSQLiteDataAccess.FireProcedureReturnScalar(c, 0, "SELECT group_concat(a || ' ' || b || ' ' || v) FROM [tbl Pair]"))   ' a two-column key is no id
     End Using
     Assert.Contains("tbl_New: Table is missing! Creating table tbl_New ... SUCCESSFUL", sync._SyncLog)
     Assert.Contains("Adding Column Flag ... OK, Update: OK", sync._SyncLog)
     Assert.Contains("Synced 2 rows.", sync._SyncLog)
+    Assert.Contains("ERROR: multiple id columns!", sync._SyncLog)
 
     ' a second run finds everything in place
     Dim again As New cls_MKSQLiteDBSync(tpl, work, cls_MKSQLiteDBSync.enm_MKSQLiteDBSyncOptions.CreateTables Or cls_MKSQLiteDBSync.enm_MKSQLiteDBSyncOptions.CreateColumns)
