@@ -182,9 +182,9 @@ Public Class cls_MKSQLiteDataAccess
         ' Table names cannot be bound as parameters, so SettingTableName goes into the text while
         ' the key is bound as @p0. A result of Nothing means either a missing key or an error.
         Dim SQLCMD As String = "SELECT Value FROM " & SettingTableName & " WHERE Key = @p0"
-        Return FireParameterizedScalar(cnn, CommandTimeout, SQLCMD, transaction, SettingName)
+        Return FireParameterizedScalar(cnn, CommandTimeout, SQLCMD, transaction, False, SettingName)
     End Function
-    Private Shared Function FireParameterizedScalar(cnn As SQLiteConnection, CommandTimeout As Integer, SQLStatement As String, transaction As SQLiteTransaction, ParamArray values() As Object) As Object
+    Private Shared Function FireParameterizedScalar(cnn As SQLiteConnection, CommandTimeout As Integer, SQLStatement As String, transaction As SQLiteTransaction, ThrowErrors As Boolean, ParamArray values() As Object) As Object
         Dim open As Boolean = OpenConnection(cnn)
         Try
             Using cmd As New SQLiteCommand(SQLStatement, cnn)
@@ -200,6 +200,7 @@ Public Class cls_MKSQLiteDataAccess
             End Using
         Catch ex As Exception
             If ShowErrorMessages Then MsgBox(ex.Message, MsgBoxStyle.Exclamation, "ERROR")
+            If ThrowErrors Then Throw
             Return Nothing
         Finally
             If open Then CloseConnection(cnn)
@@ -215,17 +216,17 @@ Public Class cls_MKSQLiteDataAccess
     ''' <param name="SettingTableName">Datenbanktabelle</param>
     ''' <remarks></remarks>
     Public Shared Sub SetSetting(cnn As SQLiteConnection, CommandTimeout As Integer, SettingName As String, SettingValue As Object, Optional transaction As SQLiteTransaction = Nothing, Optional SettingTableName As String = "tbl_Settings")
-        Dim tbl_Setting_ID As Integer = NZ(Of Integer)(FireParameterizedScalar(cnn, CommandTimeout, "SELECT id_Settings FROM " & SettingTableName & " WHERE Key = @p0 LIMIT 1", transaction, SettingName), 0)
+        Dim tbl_Setting_ID As Integer = NZ(Of Integer)(FireParameterizedScalar(cnn, CommandTimeout, "SELECT id_Settings FROM " & SettingTableName & " WHERE Key = @p0 LIMIT 1", transaction, True, SettingName), 0)
         ' An id of 0, whether from no row or from NULL, counts as a missing key and leads to an
         ' INSERT. Any other id is updated in place, with the value passed first for @p0 and the id
         ' second for @p1. The lookup and the write are separate statements, and only a passed
         ' transaction keeps them together.
         If tbl_Setting_ID = 0 Then
             'Key noch nicht vorhanden
-            FireParameterizedScalar(cnn, CommandTimeout, "INSERT INTO " & SettingTableName & " (Key, Value) VALUES (@p0, @p1)", transaction, SettingName, SettingValue)
+            FireParameterizedScalar(cnn, CommandTimeout, "INSERT INTO " & SettingTableName & " (Key, Value) VALUES (@p0, @p1)", transaction, True, SettingName, SettingValue)
         Else
             'Key vorhanden - Wert updaten
-            FireParameterizedScalar(cnn, CommandTimeout, "UPDATE " & SettingTableName & " SET Value = @p0 WHERE id_Settings = @p1", transaction, SettingValue, tbl_Setting_ID)
+            FireParameterizedScalar(cnn, CommandTimeout, "UPDATE " & SettingTableName & " SET Value = @p0 WHERE id_Settings = @p1", transaction, True, SettingValue, tbl_Setting_ID)
         End If
     End Sub
     ''' <summary>
@@ -234,11 +235,16 @@ Public Class cls_MKSQLiteDataAccess
     ''' <param name="cnn">SQLiteConnection</param>
     Public Shared Sub EnableHighPerformance(cnn As SQLiteConnection)
         'Hochperformance einschalten
-        Call New SQLiteCommand("PRAGMA synchronous=OFF", cnn).ExecuteNonQuery()
-        Call New SQLiteCommand("PRAGMA count_changes=OFF", cnn).ExecuteNonQuery()
-        ' With the rollback journal held in memory, a crash or power loss during a write can leave
-        ' the database file corrupt.
-        Call New SQLiteCommand("PRAGMA journal_mode=MEMORY", cnn).ExecuteNonQuery()
-        Call New SQLiteCommand("PRAGMA temp_store=MEMORY", cnn).ExecuteNonQuery()
+        Using cmd As New SQLiteCommand("PRAGMA synchronous=OFF", cnn)
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = "PRAGMA count_changes=OFF"
+            cmd.ExecuteNonQuery()
+            ' With the rollback journal held in memory, a crash or power loss during a write can leave
+            ' the database file corrupt.
+            cmd.CommandText = "PRAGMA journal_mode=MEMORY"
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = "PRAGMA temp_store=MEMORY"
+            cmd.ExecuteNonQuery()
+        End Using
     End Sub
 End Class

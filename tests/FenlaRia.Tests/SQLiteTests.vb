@@ -30,6 +30,7 @@ Public Class SQLiteTests
     Assert.Equal("Light", cls_MKSQLiteDataAccess.GetSetting(cnn, 0, "Theme"))
     Assert.Equal(1L, cls_MKSQLiteDataAccess.FireProcedureReturnScalar(cnn, 0, "SELECT COUNT(*) FROM tbl_Settings"))
     Assert.Null(cls_MKSQLiteDataAccess.GetSetting(cnn, 0, "Missing"))
+    Assert.Throws(Of SQLiteException)(Sub() cls_MKSQLiteDataAccess.SetSetting(cnn, 0, "Theme", "Dark", Nothing, "tbl_Missing"))
     Assert.Null(cls_MKSQLiteDataAccess.FireProcedureReturnScalar(cnn, 0, "SELECT * FROM no_such_table"))
     Assert.Throws(Of SQLiteException)(Function() cls_MKSQLiteDataAccess.FireProcedure(cnn, 0, "bogus statement"))
 
