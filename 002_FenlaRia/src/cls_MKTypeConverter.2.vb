@@ -27,7 +27,7 @@ Public Class ColumnNameObject
   ''' Returns the raw name, which is Nothing for an instance built with the parameterless
   ''' constructor.
   ''' </summary>
-  Public Function ToString() As String
+  Public Overrides Function ToString() As String
     Return _ColumnName
   End Function
 
@@ -55,7 +55,7 @@ Public Class TableNameObject
     End Get
   End Property
 
-  Public Function ToString() As String
+  Public Overrides Function ToString() As String
     Return _TableName
   End Function
 
