@@ -491,6 +491,7 @@ Public Class cmp_MKBindableTableAdapter
     ''' </summary>
     Private Function TestSelectConnection(ByVal TableName As String) As String
         Dim sError As String = Nothing
+        Dim WasClosed As Boolean
         Try
             Dim cmd As SqlCommand = New SqlCommand
             ' A CommandTimeout of 0 means the command waits without limit.
@@ -501,11 +502,12 @@ Public Class cmp_MKBindableTableAdapter
             cmd.CommandType = CommandType.Text
             cmd.CommandText = "SELECT TOP 0 * FROM " & TableName
             cmd.Connection = Connection
-            Dim WasClosed As Boolean = OpenConnection()
+            WasClosed = OpenConnection()
             cmd.ExecuteNonQuery()
             If WasClosed Then CloseConnection()
         Catch ex As Exception
             sError = ex.Message
+            If WasClosed Then CloseConnection()
         End Try
 
         Return sError
@@ -655,6 +657,7 @@ Public Class cmp_MKBindableTableAdapter
     ''' </summary>
     Private Sub FillDataSetViaStoredProcedure(ByRef DS As DataSet, ByVal ParamArray FilterParams() As Object)
         Dim cmd As SqlCommand
+        Dim WasClosed As Boolean
         Try
             DS.EnforceConstraints = False
             For Each DT As DataTable In DS.Tables
@@ -664,7 +667,7 @@ Public Class cmp_MKBindableTableAdapter
             cmd = New SqlCommand(FillString, Connection)
             cmd.CommandType = CommandType.StoredProcedure
             If UseTransaction AndAlso Transaction IsNot Nothing Then cmd.Transaction = Transaction
-            Dim WasClosed As Boolean = OpenConnection()
+            WasClosed = OpenConnection()
             SqlCommandBuilder.DeriveParameters(cmd)
             If WasClosed Then CloseConnection()
             For i As Integer = 1 To cmd.Parameters.Count - 1
@@ -687,7 +690,7 @@ Public Class cmp_MKBindableTableAdapter
                 End If
             End If
         Catch ex As Exception
-            CloseConnection()
+            If WasClosed Then CloseConnection()
         Finally
             DS.EnforceConstraints = True
         End Try
@@ -1016,6 +1019,7 @@ Public Class cmp_MKBindableTableAdapter
             Throw ex
         Catch ex As Exception
             ' Any other failure rejects the row. For an Added row this removes it from the table.
+            UpdateErrorContent &= vbNewLine & ex.Message & vbNewLine
             dr.RejectChanges()
         End Try
     End Sub
@@ -1047,6 +1051,7 @@ Public Class cmp_MKBindableTableAdapter
             Command.ExecuteNonQuery()
             If WasClosed Then CloseConnection()
         Catch ex As Exception
+            UpdateErrorContent &= vbNewLine & ex.Message & vbNewLine
             dr.RejectChanges()
         End Try
     End Sub
@@ -1191,7 +1196,7 @@ Public Class cmp_MKBindableTableAdapter
                     If iUpdateTables = 0 Then dr.AcceptChanges()
                 Next
             Next
-            If iResult > 0 Then IIf(iResult = 1, "Ein Datensatz konnte nicht gelöscht werden, er wird bereits verwendet.", iResult & " Datensätze konnten nicht gelöscht werden, sie werden bereits verwendet.")
+            If iResult > 0 Then UpdateErrorContent &= vbNewLine & IIf(iResult = 1, "Ein Datensatz konnte nicht gelöscht werden, er wird bereits verwendet.", iResult & " Datensätze konnten nicht gelöscht werden, sie werden bereits verwendet.") & vbNewLine
             If bReFillWhenFinished Then
                 _semFill = False
                 If _fillAfterUpdate Then Fill(_last_Filter_Array)
@@ -1202,6 +1207,8 @@ Public Class cmp_MKBindableTableAdapter
         Finally
             _semUpdate = False
             _semFill = False
+            If UpdateErrorContent <> "" Then MessageBox.Show(UpdateErrorContent)
+            UpdateErrorContent = ""
         End Try
     End Sub
 
@@ -1480,7 +1487,7 @@ Public Class cmp_MKBindableTableAdapter
                     ' A closed connection obtained from the delegate is opened once here.
                     If _connection IsNot Nothing AndAlso _connection.State = ConnectionState.Closed Then _connection.Open()
                 End If
-                If _connection.State = ConnectionState.Open OrElse _connection.State = ConnectionState.Closed OrElse D_GetFormConnection Is Nothing Then
+                If _connection Is Nothing OrElse _connection.State = ConnectionState.Open OrElse _connection.State = ConnectionState.Closed OrElse D_GetFormConnection Is Nothing Then
                     gotConnection = _connection
                 Else
                     gotConnection = D_GetFormConnection.Invoke
@@ -1724,6 +1731,8 @@ Public Class cmp_MKBindableTableAdapter
             _semUpdate = False
             RaiseEvent AfterFill(Me, New EventArgs)
         Catch
+            _IsFilling = False
+            _semUpdate = False
         End Try
     End Sub
     Public Sub Update()

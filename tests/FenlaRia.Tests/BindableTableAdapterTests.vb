@@ -100,7 +100,10 @@ Public Class BindableTableAdapterTests
       keep.Delete()
       ta.Table.Select("name = 'b'")(0).Delete()
       Assert.Contains("deleted b", log)
-      ta.Update()
+      Using closer As New DialogCloser()
+        ta.Update()
+        Assert.Equal({vbNewLine & "Ein Datensatz konnte nicht gelöscht werden, er wird bereits verwendet." & vbNewLine}, closer.Texts.ToArray())
+      End Using
       Assert.Equal(0L, Count(cnn, "name = 'b'"))
       Assert.Equal(1L, Count(cnn, "name = 'keep'"))   ' gp_SafeDelete refused it
       Assert.Equal({keepId.ToString()}, ta.ErrorIDs.ToArray())
