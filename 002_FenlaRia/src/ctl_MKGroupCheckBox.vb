@@ -41,7 +41,10 @@ Partial Public Class ctl_MKGroupCheckBox
       MyBase.Text = Value
       cb_Caption.Text = Value
       ' For measured text of 60x13 the caption becomes 80x15, and the minimum height becomes 17.
-      Dim TextSize As SizeF = Me.CreateGraphics().MeasureString(MyBase.Text, Me.Font)
+      Dim TextSize As SizeF
+      Using g As Graphics = Me.CreateGraphics()
+        TextSize = g.MeasureString(MyBase.Text, Me.Font)
+      End Using
       cb_Caption.Size = New Size(CInt(TextSize.Width + 20), CInt(TextSize.Height + 2))
       Me.MinimumSize = New Size(0, cb_Caption.Size.Height + 2)
 
