@@ -38,6 +38,13 @@ Public Class BindableTableAdapterTests
       Assert.Single(sp.Table.Rows)
       Assert.Equal("b", sp.Table.Rows(0)("name"))
       Assert.Equal(New Object() {"y"}, sp.GetFillParams)
+      Dim dsFill As New cmp_MKBindableTableAdapter(cnn, FillMethod.StoredProcedure, "[dbo].[gp_ItemsByCat]") With {.Fill_DataSet = True}
+      dsFill.Fill("y")
+      dsFill.Table.Constraints.Add(New UniqueConstraint(dsFill.Table.Columns("cat")))
+      dsFill.Fill("x")   ' both rows share cat x, so turning constraints back on fails
+      dsFill.Table.Constraints.Clear()
+      dsFill.Fill("y")
+      Assert.Equal("b", dsFill.Table.Rows(0)("name"))   ' a failed fill does not block the next one
       Dim ret As New cls_FillReturn()
       sp.Fill("x", ret)
       Assert.Equal(2, sp.Table.Rows.Count)
