@@ -209,8 +209,7 @@ Public NotInheritable Class cls_MKTypeConverter
 		If String.IsNullOrEmpty(Str) Then Return Nothing
 
 		Try
-			Dim D As Decimal = Convert.ToDecimal(Str)
-			Return D
+			Return Convert.ToDecimal(Str)
 		Catch ex As Exception
 			Return Nothing
 		End Try
@@ -652,12 +651,10 @@ Public NotInheritable Class cls_MKTypeConverter
 					Return Convert.ToByte(Del)
 				Case "Curr"
 					Del = Mid(Del, 6)
-					Dim D As Decimal = Convert.ToDecimal(Del)
-					Return D
+					Return Convert.ToDecimal(Del)
 				Case "Dec:"
 					Del = Mid(Del, 5)
-					Dim D As Decimal = Convert.ToDecimal(Del)
-					Return D
+					Return Convert.ToDecimal(Del)
 				Case "Dbl:"
 					Del = Mid(Del, 5)
 					Return Convert.ToDouble(Del)
@@ -666,8 +663,7 @@ Public NotInheritable Class cls_MKTypeConverter
 					Return Convert.ToInt32(Del)
 				Case "Long"
 					Del = Mid(Del, 6)
-					Dim D As Long = Convert.ToInt64(Del)
-					Return D
+					Return Convert.ToInt64(Del)
 				Case "Shrt"
 					Del = Mid(Del, 6)
 					Return Convert.ToInt16(Del)
