@@ -34,9 +34,6 @@ Public Class cls_MKWebClient
             sPage = FetchURLToString(sURL, sUserAgentHeader, False, ErrorText)
             If ErrorText.Contains("(503) Server Unavailable") Then
                 sPage = ""
-                ' Restores the used attempt, so 503 replies never consume MaxTries and retrying
-                ' continues while the server is unavailable.
-                iTries += 1
             End If
             ' A missing page won't appear on retry, so stop at once and return an empty string.
             If ErrorText.Contains("(404) Not Found") Then

@@ -24,6 +24,7 @@ Public Class WebClientTests
                                      If p = "/page" Then body = "hello " & ctx.Request.UserAgent
                                      If p = "/missing" Then ctx.Response.StatusCode = 404
                                      If p = "/late" AndAlso hits(p) >= 3 Then body = "finally"
+                                     If p = "/busy" Then ctx.Response.StatusCode = 503 : ctx.Response.StatusDescription = "Server Unavailable"
                                      Dim b() As Byte = Text.Encoding.UTF8.GetBytes(body)
                                      ctx.Response.OutputStream.Write(b, 0, b.Length)
                                      ctx.Response.Close()
@@ -43,6 +44,11 @@ Public Class WebClientTests
       Assert.Equal(3, hits("/late"))
       Assert.Equal("", cls_MKWebClient.FetchURLToStringSafe(prefix & "empty", "agent", err, 2))
       Assert.Equal(2, hits("/empty"))
+      Dim busyErr As String = ""
+      Dim busy As Tasks.Task(Of String) = Tasks.Task.Run(Function() cls_MKWebClient.FetchURLToStringSafe(prefix & "busy", "agent", busyErr, 3))
+      Assert.True(busy.Wait(TimeSpan.FromSeconds(30)))   ' a server that stays unavailable ends after MaxTries
+      Assert.Equal("", busy.Result)
+      Assert.Equal(3, hits("/busy"))
       listener.Stop()
     End Using
   End Sub
