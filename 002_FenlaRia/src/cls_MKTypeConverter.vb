@@ -111,7 +111,7 @@ Public NotInheritable Class cls_MKTypeConverter
 		For intI = 0 To toCheck.Length - 1
 			Try
 				Dim toCheck_val As Object = toCheck(intI)
-				If Not String.IsNullOrEmpty(CStr(toCheck(intI))) Then
+				If Not String.IsNullOrEmpty(NZ(toCheck(intI), "")) Then
 					' The markers are compared case-sensitively. They let string arguments stand
 					' for DBNull or Nothing.
 					If String.Compare(CStr(toCheck(intI)), "<DBNULL>", False) = 0 Then toCheck_val = DBNull.Value

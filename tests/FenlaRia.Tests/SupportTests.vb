@@ -12,6 +12,7 @@ Public Class SupportTests
     Assert.True(cls_MKTypeConverter.isVal(1L, 3, 1))
     Assert.True(cls_MKTypeConverter.isVal(Nothing, "<NULL>"))
     Assert.False(cls_MKTypeConverter.isVal("a", "b"))
+    Assert.True(cls_MKTypeConverter.isVal(DBNull.Value, 1, DBNull.Value))
 
     Assert.Equal("NULL", cls_MKTypeConverter.getSQLFormat(DBNull.Value))
     Assert.Equal("1", cls_MKTypeConverter.getSQLFormat(True))
