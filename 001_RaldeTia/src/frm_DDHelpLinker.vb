@@ -334,7 +334,8 @@ Public Class frm_DDHelpLinker
                     Dim oldNode As Xml.XmlNode = webList.Item(0)
                     Dim newNode As Xml.XmlNode = cls_MKHelp.m_XMLMappings.CreateNode(Xml.XmlNodeType.Text, "", "")
                     newNode.Value = frmChange.ddtbURL.Text
-                    oldNode.ReplaceChild(newNode, oldNode.FirstChild)
+                    ' A URL saved empty leaves no child once the map is reloaded.
+                    If oldNode.FirstChild Is Nothing Then oldNode.AppendChild(newNode) Else oldNode.ReplaceChild(newNode, oldNode.FirstChild)
                 End If
                 ' Writes the whole in-memory map document back, including any other links already
                 ' loaded.

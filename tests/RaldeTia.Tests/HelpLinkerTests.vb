@@ -5,10 +5,19 @@ Public Class HelpLinkerTests
     Return doc
   End Function
 
+  Private Shared NewHelpURL As String
+
+  Private Shared Sub SaveBaseSettings(frm As Form, url As String)
+    NewHelpURL = url
+    AddHandler Application.Idle, AddressOf AnswerNewHelp
+    DialogCloser.Find(Of ctl_MKDXSimpleButton)(frm, "ddbGrundeinstellungen").PerformClick()
+    RemoveHandler Application.Idle, AddressOf AnswerNewHelp
+  End Sub
+
   Private Shared Sub AnswerNewHelp(sender As Object, e As EventArgs)
     For Each f As Form In Application.OpenForms
       If TypeOf f Is frm_DDNewHelp AndAlso f.Visible Then
-        DialogCloser.Find(Of ctl_MKDXTextEdit)(f, "ddtbURL").Text = "http://localhost/help/"
+        DialogCloser.Find(Of ctl_MKDXTextEdit)(f, "ddtbURL").Text = NewHelpURL
         DialogCloser.Find(Of ctl_MKDXSimpleButton)(f, "ddbOK").PerformClick()
         Return
       End If
@@ -60,12 +69,14 @@ Public Class HelpLinkerTests
         Assert.Contains("Verknüpfung erfolgreich gelöscht.", closer.Texts)
         Assert.Equal(0, OnDisk(map).GetElementsByTagName("entry").Count)
 
-        AddHandler Application.Idle, AddressOf AnswerNewHelp
-        DialogCloser.Find(Of ctl_MKDXSimpleButton)(frm, "ddbGrundeinstellungen").PerformClick()
-        RemoveHandler Application.Idle, AddressOf AnswerNewHelp
+        SaveBaseSettings(frm, "http://localhost/help/")
         Dim saved As Xml.XmlDocument = OnDisk(map)
         Assert.Equal("help.chm", saved.SelectSingleNode("doc/chm").InnerText)
         Assert.Equal("http://localhost/help/", saved.SelectSingleNode("doc/web").InnerText)
+        SaveBaseSettings(frm, "")   ' an empty URL leaves the web element empty once the map is reloaded
+        cls_MKHelp.m_XMLMappings.Load(map)
+        SaveBaseSettings(frm, "http://localhost/other/")
+        Assert.Equal("http://localhost/other/", OnDisk(map).SelectSingleNode("doc/web").InnerText)
       End Using
     Finally
       Directory.SetCurrentDirectory(oldDir)
